@@ -1,0 +1,6 @@
+''' <summary>
+''' Borderless splash; its background color is the transparency key.
+''' </summary>
+Public Class Inicio
+
+End Class
