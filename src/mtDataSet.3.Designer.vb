@@ -490,7 +490,7 @@ Partial Public Class mtDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub AddMaestros_III_SemestreRow(ByVal row As Maestros_III_SemestreRow)
+        Public Overloads Sub AddMaestros_III_SemestreRow(ByVal row As Maestros_III_SemestreRow)
             Me.Rows.Add(row)
         End Sub
         

@@ -492,6 +492,151 @@ Partial Public Class mtDataSet
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event Maestros_V_SemestreRowChanged As Maestros_V_SemestreRowChangeEventHandler
         
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event Maestros_V_SemestreRowDeleting As Maestros_V_SemestreRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event Maestros_V_SemestreRowDeleted As Maestros_V_SemestreRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As Maestros_V_SemestreDataTable = CType(MyBase.Clone,Maestros_V_SemestreDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New Maestros_V_SemestreDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub InitVars()
+            Me.columnNumero = MyBase.Columns("Numero")
+            Me.columnMatricula = MyBase.Columns("Matricula")
+            Me.columnNombre_del_Alumno = MyBase.Columns("Nombre del Alumno")
+            Me.columnSemestre = MyBase.Columns("Semestre")
+            Me.columnGrupo = MyBase.Columns("Grupo")
+            Me.columnMaestro = MyBase.Columns("Maestro")
+            Me.columnMateria = MyBase.Columns("Materia")
+            Me.columnPRIMER_PARCIAL = MyBase.Columns("PRIMER PARCIAL")
+            Me.columnAsistencia_1 = MyBase.Columns("Asistencia 1")
+            Me.columnFecha_PRIMER_PARCIAL = MyBase.Columns("Fecha PRIMER PARCIAL")
+            Me.columnSEGUNDO_PARCIAL = MyBase.Columns("SEGUNDO PARCIAL")
+            Me.columnAsistencia_2 = MyBase.Columns("Asistencia 2")
+            Me.columnFecha_SEGUNDO_PARCIAL = MyBase.Columns("Fecha SEGUNDO PARCIAL")
+            Me.columnTERCER_PARCIAL = MyBase.Columns("TERCER PARCIAL")
+            Me.columnAsistencia_3 = MyBase.Columns("Asistencia 3")
+            Me.columnFecha_TERCER_PARCIAL = MyBase.Columns("Fecha TERCER PARCIAL")
+            Me.columnPROMEDIO_CALIFICACION = MyBase.Columns("PROMEDIO CALIFICACION")
+            Me.columnPROMEDIO_ASISTENCIAS = MyBase.Columns("PROMEDIO ASISTENCIAS")
+            Me.columnTurno = MyBase.Columns("Turno")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Private Sub InitClass()
+            Me.columnNumero = New Global.System.Data.DataColumn("Numero", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNumero)
+            Me.columnMatricula = New Global.System.Data.DataColumn("Matricula", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMatricula)
+            Me.columnNombre_del_Alumno = New Global.System.Data.DataColumn("Nombre del Alumno", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNombre_del_Alumno)
+            Me.columnSemestre = New Global.System.Data.DataColumn("Semestre", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSemestre)
+            Me.columnGrupo = New Global.System.Data.DataColumn("Grupo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnGrupo)
+            Me.columnMaestro = New Global.System.Data.DataColumn("Maestro", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMaestro)
+            Me.columnMateria = New Global.System.Data.DataColumn("Materia", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMateria)
+            Me.columnPRIMER_PARCIAL = New Global.System.Data.DataColumn("PRIMER PARCIAL", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPRIMER_PARCIAL)
+            Me.columnAsistencia_1 = New Global.System.Data.DataColumn("Asistencia 1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAsistencia_1)
+            Me.columnFecha_PRIMER_PARCIAL = New Global.System.Data.DataColumn("Fecha PRIMER PARCIAL", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFecha_PRIMER_PARCIAL)
+            Me.columnSEGUNDO_PARCIAL = New Global.System.Data.DataColumn("SEGUNDO PARCIAL", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSEGUNDO_PARCIAL)
+            Me.columnAsistencia_2 = New Global.System.Data.DataColumn("Asistencia 2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAsistencia_2)
+            Me.columnFecha_SEGUNDO_PARCIAL = New Global.System.Data.DataColumn("Fecha SEGUNDO PARCIAL", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFecha_SEGUNDO_PARCIAL)
+            Me.columnTERCER_PARCIAL = New Global.System.Data.DataColumn("TERCER PARCIAL", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTERCER_PARCIAL)
+            Me.columnAsistencia_3 = New Global.System.Data.DataColumn("Asistencia 3", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAsistencia_3)
+            Me.columnFecha_TERCER_PARCIAL = New Global.System.Data.DataColumn("Fecha TERCER PARCIAL", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFecha_TERCER_PARCIAL)
+            Me.columnPROMEDIO_CALIFICACION = New Global.System.Data.DataColumn("PROMEDIO CALIFICACION", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPROMEDIO_CALIFICACION)
+            Me.columnPROMEDIO_ASISTENCIAS = New Global.System.Data.DataColumn("PROMEDIO ASISTENCIAS", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPROMEDIO_ASISTENCIAS)
+            Me.columnTurno = New Global.System.Data.DataColumn("Turno", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTurno)
+            Me.columnNumero.MaxLength = 255
+            Me.columnMatricula.MaxLength = 255
+            Me.columnNombre_del_Alumno.MaxLength = 255
+            Me.columnSemestre.MaxLength = 255
+            Me.columnGrupo.MaxLength = 255
+            Me.columnMaestro.MaxLength = 255
+            Me.columnMateria.MaxLength = 255
+            Me.columnPRIMER_PARCIAL.MaxLength = 255
+            Me.columnAsistencia_1.MaxLength = 255
+            Me.columnFecha_PRIMER_PARCIAL.MaxLength = 255
+            Me.columnSEGUNDO_PARCIAL.MaxLength = 255
+            Me.columnAsistencia_2.MaxLength = 255
+            Me.columnFecha_SEGUNDO_PARCIAL.MaxLength = 255
+            Me.columnTERCER_PARCIAL.MaxLength = 255
+            Me.columnAsistencia_3.MaxLength = 255
+            Me.columnFecha_TERCER_PARCIAL.MaxLength = 255
+            Me.columnPROMEDIO_CALIFICACION.MaxLength = 255
+            Me.columnPROMEDIO_ASISTENCIAS.MaxLength = 255
+            Me.columnTurno.MaxLength = 255
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New Maestros_V_SemestreRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(Maestros_V_SemestreRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent Maestros_V_SemestreRowChanged(Me, New Maestros_V_SemestreRowChangeEvent(CType(e.Row,Maestros_V_SemestreRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent Maestros_V_SemestreRowChanging(Me, New Maestros_V_SemestreRowChangeEvent(CType(e.Row,Maestros_V_SemestreRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent Maestros_V_SemestreRowDeleted(Me, New Maestros_V_SemestreRowChangeEvent(CType(e.Row,Maestros_V_SemestreRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent Maestros_V_SemestreRowDeleting(Me, New Maestros_V_SemestreRowChangeEvent(CType(e.Row,Maestros_V_SemestreRow), e.Action))
+        End Sub
     End Class
     
 End Class
