@@ -22,6 +22,33 @@ Partial Public Class Form1
     ''' </summary>
     Public TITULO As String
 
+    ''' <summary>
+    ''' Set by Validar_Contraseña when the teacher's password is right.
+    ''' </summary>
+    Public Usuario As Boolean
+    Dim Verificacion As Boolean
+    Dim Fil, TEXTOS2 As String
+
+    ''' <summary>
+    ''' Opens conexDK on mt.dat, again after a save has closed it, and makes commDK its text command.
+    ''' </summary>
+    Private Sub INICIARCONEXION()
+        Try
+            If conexDK Is Nothing Then conexDK = New System.Data.OleDb.OleDbConnection(My.Settings.mtConnectionString)
+            If conexDK.State = ConnectionState.Closed Then conexDK.Open()
+            commDK = New System.Data.OleDb.OleDbCommand
+            commDK.Connection = conexDK
+            commDK.CommandType = CommandType.Text
+        Catch ex As Exception
+            If Err.Number = 5 Then
+                MsgBox("no se pudo encontrar el archivo de la base de datos")
+                End
+            Else
+                MsgBox(Err.Description, MsgBoxStyle.Exclamation, TITULO)
+            End If
+        End Try
+    End Sub
+
     Friend WithEvents Maestros_I_SemestreDataGridView As System.Windows.Forms.DataGridView
     Friend WithEvents Maestros_III_SemestreDataGridView As System.Windows.Forms.DataGridView
     Friend WithEvents Maestros_V_SemestreDataGridView As System.Windows.Forms.DataGridView
@@ -277,6 +304,55 @@ L5:     On Error GoTo L5
                 MsgBox(Err.Description, vbExclamation, TITULO)
             End Try
         Next
+    End Sub
+    ''' <summary>
+    ''' A student can't have attended more sessions than were held: the highest attendance in the
+    ''' partial's grid column raises its session box to it when the box holds less.
+    ''' </summary>
+    Private Sub Buscar_ValorAlto(ByVal Columna As Integer, ByVal Caja As TextBox)
+        Dim Alto As Double = 0
+        For Fila = 0 To DGV_CALIFICACIONALUMNOS.Rows.Count - 1
+            If Val("" & DGV_CALIFICACIONALUMNOS.Rows(Fila).Cells(Columna).Value) > Alto Then Alto = Val("" & DGV_CALIFICACIONALUMNOS.Rows(Fila).Cells(Columna).Value)
+        Next
+        If Val(Caja.Text) < Alto Then Caja.Text = Alto
+    End Sub
+    Private Sub Buscar_ValorAltoParcial1()
+        Buscar_ValorAlto(5, txt_asistencia1)
+    End Sub
+    Private Sub Buscar_ValorAltoParcial2()
+        Buscar_ValorAlto(7, txt_asistencia2)
+    End Sub
+    Private Sub Buscar_ValorAltoParcial3()
+        Buscar_ValorAlto(9, txt_asistencia3)
+    End Sub
+    ''' <summary>
+    ''' Stores the partial's session count in the Asistencias row of the group, teacher and subject,
+    ''' which Asistencias_por_Grupo reads back. commDK is left without parameters for the
+    ''' MODIFICANDO_ routines that follow.
+    ''' </summary>
+    Private Sub TotalAsistencias(ByVal Columna As String, ByVal Caja As TextBox)
+        SQL = "UPDATE Asistencias SET " & Columna & "=? WHERE Grupo=? AND Maestro=? AND Materia=?"
+        commDK.CommandText = SQL
+        commDK.Parameters.Clear()
+        commDK.Parameters.AddWithValue("@p1", Caja.Text)
+        commDK.Parameters.AddWithValue("@p2", cbo_GRUPO.Text)
+        commDK.Parameters.AddWithValue("@p3", cbo_Docente.Text)
+        commDK.Parameters.AddWithValue("@p4", cbo_MATERIA.Text)
+        Try
+            commDK.ExecuteNonQuery()
+        Catch ex As Exception
+            MsgBox(Err.Description, vbExclamation, TITULO)
+        End Try
+        commDK.Parameters.Clear()
+    End Sub
+    Private Sub TotalAsistenciasParcial1()
+        TotalAsistencias("ASISTENCIA1", txt_asistencia1)
+    End Sub
+    Private Sub TotalAsistenciasParcial2()
+        TotalAsistencias("ASISTENCIA2", txt_asistencia2)
+    End Sub
+    Private Sub TotalAsistenciasParcial3()
+        TotalAsistencias("ASISTENCIA3", txt_asistencia3)
     End Sub
     ''' <summary>
     ''' Example: O'Neil becomes O''Neil, which keeps the quote inside the SQL literal instead of

@@ -492,4 +492,91 @@ TERMINARGUARDAR1:
         cbo_TParcialC.Items.RemoveAt(cbo_TParcialC.Items.Count - 1)
         cbo_ATParcialC.Items.RemoveAt(cbo_ATParcialC.Items.Count - 1)
     End Sub
+    Private Sub Imprimir_1Parcial()
+        Imprimir_Formato(DGV_Parcial1)
+    End Sub
+    Private Sub Imprimir_2Parcial()
+        Imprimir_Formato(DGV_Parcial2)
+    End Sub
+    Private Sub Imprimir_3Parcial()
+        Imprimir_Formato(DGV_Parcial3)
+    End Sub
+    ''' <summary>
+    ''' Writes the partial's grade format to the file chosen in SaveFileDialog4: the heading, the
+    ''' header texts of the partial's grid and one row per student from ListBox2, which holds the
+    ''' grid's cells row by row. A .docx gets a Word document; .doc and .txt get tab-separated text.
+    ''' </summary>
+    Private Sub Imprimir_Formato(ByVal Tabla As DataGridView)
+        SaveFileDialog4.FileName = ""
+        SaveFileDialog4.ShowDialog()
+        If SaveFileDialog4.FileName = "" Then Exit Sub
+        Dim Encabezado() As String = {"Ciclo Escolar: " & txt_CicloEscolar.Text, "Semestre: " & cbo_SEMESTRE.Text, "Grupo: " & cbo_GRUPO.Text, "Carrera: " & txt_CARRERA.Text, "Docente: " & cbo_Docente.Text, "Materia: " & cbo_MATERIA.Text, txt_Parciales.Text & "   Fecha: " & lbl_Fecha.Text}
+        Dim Columnas As Integer = Tabla.Columns.Count
+        Dim Filas As New List(Of String())
+        Dim Celdas(Columnas - 1) As String
+        For Columna = 0 To Columnas - 1
+            Celdas(Columna) = Tabla.Columns(Columna).HeaderText
+        Next
+        Filas.Add(Celdas)
+        For Elemento = 0 To ListBox2.Items.Count - 1 Step Columnas
+            ReDim Celdas(Columnas - 1)
+            For Columna = 0 To Columnas - 1
+                If Elemento + Columna < ListBox2.Items.Count Then Celdas(Columna) = ListBox2.Items(Elemento + Columna)
+            Next
+            Filas.Add(Celdas)
+        Next
+        If LCase(Path.GetExtension(SaveFileDialog4.FileName)) = ".docx" Then
+            Escribir_Docx(SaveFileDialog4.FileName, Encabezado, Filas)
+        Else
+            Dim Lineas As New List(Of String)(Encabezado)
+            For Each Fila In Filas
+                Lineas.Add(String.Join(vbTab, Fila))
+            Next
+            File.WriteAllLines(SaveFileDialog4.FileName, Lineas)
+        End If
+    End Sub
+    ''' <summary>
+    ''' A WordprocessingML package: one paragraph per heading line, then a bordered table.
+    ''' </summary>
+    Private Sub Escribir_Docx(ByVal Archivo As String, ByVal Encabezado() As String, ByVal Filas As List(Of String()))
+        Const W As String = "http://schemas.openxmlformats.org/wordprocessingml/2006/main"
+        Using Paquete As System.IO.Packaging.Package = System.IO.Packaging.Package.Open(Archivo, FileMode.Create)
+            Dim Parte As System.IO.Packaging.PackagePart = Paquete.CreatePart(New Uri("/word/document.xml", UriKind.Relative), "application/vnd.openxmlformats-officedocument.wordprocessingml.document.main+xml")
+            Using Escritor As System.Xml.XmlWriter = System.Xml.XmlWriter.Create(Parte.GetStream(FileMode.Create))
+                Escritor.WriteStartElement("w", "document", W)
+                Escritor.WriteStartElement("body", W)
+                For Each Linea In Encabezado
+                    Escritor.WriteStartElement("p", W)
+                    Escritor.WriteStartElement("r", W)
+                    Escritor.WriteElementString("t", W, Linea)
+                    Escritor.WriteEndElement()
+                    Escritor.WriteEndElement()
+                Next
+                Escritor.WriteStartElement("tbl", W)
+                Escritor.WriteStartElement("tblPr", W)
+                Escritor.WriteStartElement("tblBorders", W)
+                For Each Borde In {"top", "left", "bottom", "right", "insideH", "insideV"}
+                    Escritor.WriteStartElement(Borde, W)
+                    Escritor.WriteAttributeString("val", W, "single")
+                    Escritor.WriteEndElement()
+                Next
+                Escritor.WriteEndElement()
+                Escritor.WriteEndElement()
+                For Each Fila In Filas
+                    Escritor.WriteStartElement("tr", W)
+                    For Each Celda In Fila
+                        Escritor.WriteStartElement("tc", W)
+                        Escritor.WriteStartElement("p", W)
+                        Escritor.WriteStartElement("r", W)
+                        Escritor.WriteElementString("t", W, Celda)
+                        Escritor.WriteEndElement()
+                        Escritor.WriteEndElement()
+                        Escritor.WriteEndElement()
+                    Next
+                    Escritor.WriteEndElement()
+                Next
+            End Using
+            Paquete.CreateRelationship(Parte.Uri, System.IO.Packaging.TargetMode.Internal, "http://schemas.openxmlformats.org/officeDocument/2006/relationships/officeDocument")
+        End Using
+    End Sub
 End Class

@@ -410,7 +410,7 @@ siguiente4:
         GroupBox1.Height = (Me.Height - 92)
     End Sub
 
-    Private Sub cbo_SEMESTRE_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cbo_SEMESTRE_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbo_SEMESTRE.SelectedIndexChanged
         '    'CODIGO PARA SELECCIONAR SOLO UN SEMESTRE
         DGV_CALIFICACIONALUMNOS.Rows.Clear()
         cbo_GRUPO.Items.Clear()
@@ -435,7 +435,7 @@ siguiente4:
         btn_Guardar.Enabled = False
     End Sub
 
-    Private Sub cbo_GRUPO_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cbo_GRUPO_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbo_GRUPO.SelectedIndexChanged
         DGV_CALIFICACIONALUMNOS.Rows.Clear()
         cbo_MATERIA.Items.Clear()
         cbo_MATERIA.Text = ""
@@ -458,7 +458,7 @@ siguiente4:
 
     End Sub
 
-    Private Sub cbo_Docente_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cbo_Docente_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbo_Docente.SelectedIndexChanged
         ' Nothing in this handler re-enables the form. The whole form stays locked until the
         ' password step is done.
         Me.Enabled = False
@@ -473,7 +473,7 @@ siguiente4:
         Validar_Contraseña.Show()
     End Sub
 
-    Private Sub cbo_MATERIA_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cbo_MATERIA_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbo_MATERIA.SelectedIndexChanged
         LLENADO_POR_MATERIA()
 
         ' txt_Parciales, set once at load, decides which attendance box becomes editable and which
@@ -539,7 +539,7 @@ siguiente4:
 
     End Sub
 
-    Private Sub btn_CargarCalificacion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btn_CargarCalificacion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_CargarCalificacion.Click
         PREPARARGUARDAR()
         VERIFICADOR_CALIFICACIONES()
 

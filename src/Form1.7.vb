@@ -3,7 +3,7 @@ Partial Public Class Form1
 
 #Region "METODOS DE LOS BOTONES"
 
-    Private Sub btn_Guardar_Click(sender As Object, e As EventArgs)
+    Private Sub btn_Guardar_Click(sender As Object, e As EventArgs) Handles btn_Guardar.Click
         ' Any runtime error jumps to L1, skipping the refresh but still resetting the controls.
         ' Only the Verificacion exit below bypasses that reset.
         On Error GoTo L1
@@ -136,7 +136,7 @@ L1:
         Call ValidarParcial1y2()
     End Sub
 
-    Private Sub chk_Mostrar_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub chk_Mostrar_CheckedChanged(sender As Object, e As EventArgs) Handles chk_Mostrar.CheckedChanged
         'Verificar el estado de la seleccion
         If chk_Mostrar.CheckState = CheckState.Checked Then
             'Llamar a la funcion
@@ -151,7 +151,7 @@ L1:
     ''' Clearing the attendance boxes fires their TextChanged handlers, which turn "" back into "0".
     ''' The boxes therefore end at 0, not empty.
     ''' </summary>
-    Private Sub cbo_MATERIA_TextChanged(sender As Object, e As EventArgs)
+    Private Sub cbo_MATERIA_TextChanged(sender As Object, e As EventArgs) Handles cbo_MATERIA.TextChanged
         'Verificando si la materia esta vacioa
         If cbo_MATERIA.Text = "" Then
             'Vaciar los textbox
@@ -168,7 +168,7 @@ L1:
     ''' Cancel returns to the editing state: lists and attendance boxes are re-enabled, and export
     ''' stays off until the next save.
     ''' </summary>
-    Private Sub btn_CANCELAR_Click(sender As Object, e As EventArgs)
+    Private Sub btn_CANCELAR_Click(sender As Object, e As EventArgs) Handles btn_CANCELAR.Click
         'Llenado
         Call LLENADO_POR_MATERIA()
 
@@ -186,7 +186,7 @@ L1:
         txt_asistencia3.Enabled = True
     End Sub
 
-    Private Sub btn_Exportar_Click(sender As Object, e As EventArgs)
+    Private Sub btn_Exportar_Click(sender As Object, e As EventArgs) Handles btn_Exportar.Click
         Call PREPARARGUARDAR()
 
         ' Unchecked exports only the current period. Each export is followed by the matching
@@ -233,7 +233,7 @@ L0:
         txt_asistencia3.Enabled = True
     End Sub
 
-    Private Sub btn_Seleccionar_Click(sender As Object, e As EventArgs)
+    Private Sub btn_Seleccionar_Click(sender As Object, e As EventArgs) Handles btn_Seleccionar.Click
         ' An error during import jumps to the backup check at L0 instead of stopping.
         On Error GoTo L0
         'Borrar el contenido del textbox
@@ -287,7 +287,7 @@ L0:
         End If
     End Sub
 
-    Private Sub chk_Guardar_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub chk_Guardar_CheckedChanged(sender As Object, e As EventArgs) Handles chk_Guardar.CheckedChanged
         If chk_Guardar.CheckState = CheckState.Checked Then
             btn_Guardar.Enabled = True
         Else
@@ -300,7 +300,7 @@ L0:
     ''' Every edit is forced into 0–100. Empty becomes 0, and setting Text re-enters this handler
     ''' once with "0", which passes.
     ''' </summary>
-    Private Sub txt_asistencia1_TextChanged(sender As Object, e As EventArgs)
+    Private Sub txt_asistencia1_TextChanged(sender As Object, e As EventArgs) Handles txt_asistencia1.TextChanged
         On Error GoTo L0
         'Verificar si el textbox esta vacio
         If txt_asistencia1.Text = "" Then
@@ -321,7 +321,7 @@ L0:
         Call suma_calif()
     End Sub
 
-    Private Sub txt_asistencia2_TextChanged(sender As Object, e As EventArgs)
+    Private Sub txt_asistencia2_TextChanged(sender As Object, e As EventArgs) Handles txt_asistencia2.TextChanged
         On Error GoTo L0
         'Verificar si el textbox esta vacio
         If txt_asistencia2.Text = "" Then
@@ -339,7 +339,7 @@ L0:
         Call suma_calif()
     End Sub
 
-    Private Sub txt_asistencia3_TextChanged(sender As Object, e As EventArgs)
+    Private Sub txt_asistencia3_TextChanged(sender As Object, e As EventArgs) Handles txt_asistencia3.TextChanged
         On Error GoTo L0
         'Verificar si el textbox esta vacio
         If txt_asistencia3.Text = "" Then
@@ -359,7 +359,7 @@ L0:
 #End Region
 
 #Region "MENU STRIP"
-    Private Sub mn_Importar1_Click(sender As Object, e As EventArgs)
+    Private Sub mn_Importar1_Click(sender As Object, e As EventArgs) Handles mn_Importar1.Click
         On Error GoTo L0
         'Colocar el el cursos en el primer elemeto de la columna 
         DGV_CALIFICACIONALUMNOS.CurrentCell = DGV_CALIFICACIONALUMNOS.Rows.Item(0).Cells(0)
@@ -395,7 +395,7 @@ L0:
         End If
     End Sub
 
-    Private Sub mn_importar2_Click(sender As Object, e As EventArgs)
+    Private Sub mn_importar2_Click(sender As Object, e As EventArgs) Handles mn_importar2.Click
         On Error GoTo L0
         'Colocar el el cursos en el primer elemeto de la columna 
         DGV_CALIFICACIONALUMNOS.CurrentCell = DGV_CALIFICACIONALUMNOS.Rows.Item(0).Cells(0)
@@ -432,7 +432,7 @@ L0:
         End If
     End Sub
 
-    Private Sub mn_importar3_Click(sender As Object, e As EventArgs)
+    Private Sub mn_importar3_Click(sender As Object, e As EventArgs) Handles mn_importar3.Click
         On Error GoTo L0
         'Colocar el el cursos en el primer elemeto de la columna 
         DGV_CALIFICACIONALUMNOS.CurrentCell = DGV_CALIFICACIONALUMNOS.Rows.Item(0).Cells(0)
@@ -467,7 +467,7 @@ L0:
         End If
     End Sub
 
-    Private Sub chk_ExportarT_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub chk_ExportarT_CheckedChanged(sender As Object, e As EventArgs) Handles chk_ExportarT.CheckedChanged
         If chk_ExportarT.Text = "Exportar Todo" And chk_ExportarT.CheckState = CheckState.Checked Then
             btn_Exportar.Text = "Exportar Todo"
         Else
@@ -481,7 +481,7 @@ L0:
         End If
     End Sub
 
-    Private Sub mn_importar1y2_Click(sender As Object, e As EventArgs)
+    Private Sub mn_importar1y2_Click(sender As Object, e As EventArgs) Handles mn_importar1y2.Click
         On Error GoTo L0
         'Colocar el el cursos en el primer elemeto de la columna 
         DGV_CALIFICACIONALUMNOS.CurrentCell = DGV_CALIFICACIONALUMNOS.Rows.Item(0).Cells(0)
@@ -516,7 +516,7 @@ L0:
         End If
     End Sub
 
-    Private Sub mn_importar1al3_Click(sender As Object, e As EventArgs)
+    Private Sub mn_importar1al3_Click(sender As Object, e As EventArgs) Handles mn_importar1al3.Click
         On Error GoTo L0
         'Colocar el el cursos en el primer elemeto de la columna 
         DGV_CALIFICACIONALUMNOS.CurrentCell = DGV_CALIFICACIONALUMNOS.Rows.Item(0).Cells(0)
@@ -549,18 +549,18 @@ L0:
         End If
     End Sub
 
-    Private Sub MN_About_Click(sender As Object, e As EventArgs)
+    Private Sub MN_About_Click(sender As Object, e As EventArgs) Handles MN_About.Click
         Acerca_de.Show()
     End Sub
 
     ''' <summary>
     ''' End terminates the process at once, without raising the forms' closing events.
     ''' </summary>
-    Private Sub MN_Salir_Click(sender As Object, e As EventArgs)
+    Private Sub MN_Salir_Click(sender As Object, e As EventArgs) Handles MN_Salir.Click
         End
     End Sub
 
-    Private Sub btn_ImpFormato_Click(sender As Object, e As EventArgs)
+    Private Sub btn_ImpFormato_Click(sender As Object, e As EventArgs) Handles btn_ImpFormato.Click
         'Condicionando 
         If txt_Parciales.Text = "PARCIAL 1" Then
             'Llamando la función
@@ -590,7 +590,7 @@ L0:
         End If
     End Sub
 
-    Private Sub PictureBox2_Click(sender As Object, e As EventArgs)
+    Private Sub PictureBox2_Click(sender As Object, e As EventArgs) Handles PictureBox2.Click
         'abrir enlace
         Try
             ' Process.Start with a URL opens it in the default browser. Any failure is ignored
@@ -602,7 +602,7 @@ L0:
         End Try
     End Sub
 
-    Private Sub PictureBox1_Click(sender As Object, e As EventArgs)
+    Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles PictureBox1.Click
         'abrir enlace
         Try
             System.Diagnostics.Process.Start("https://www.gob.mx/nuevomodeloeducativo")
@@ -611,7 +611,7 @@ L0:
         End Try
     End Sub
 
-    Private Sub PictureBox3_Click(sender As Object, e As EventArgs)
+    Private Sub PictureBox3_Click(sender As Object, e As EventArgs) Handles PictureBox3.Click
         'abrir enlace
         Try
             System.Diagnostics.Process.Start("http://desarrollador.example/")
@@ -620,13 +620,13 @@ L0:
         End Try
     End Sub
 
-    Private Sub mn_fechas_Click(sender As Object, e As EventArgs)
+    Private Sub mn_fechas_Click(sender As Object, e As EventArgs) Handles mn_fechas.Click
         Fechas_Calificacion.Show()
         ' The date form is shown before this form closes.
         Me.Close()
     End Sub
 
-    Private Sub CambiarFechasToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub CambiarFechasToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CambiarFechasToolStripMenuItem.Click
         Fechas_Calificacion.Show()
         Me.Close()
     End Sub

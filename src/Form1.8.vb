@@ -15,7 +15,7 @@ Partial Public Class Form1
     Friend WithEvents Grupo As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Materia As System.Windows.Forms.DataGridViewTextBoxColumn
 
-    Private Sub mn_Import_1_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub mn_Import_1_Click(sender As System.Object, e As System.EventArgs) Handles mn_Import_1.Click
         ' Any error, including an empty grid at Rows(0), jumps to SALIR and skips the
         ' recalculation.
         On Error GoTo SALIR
@@ -46,7 +46,7 @@ SALIR:
         End If
     End Sub
 
-    Private Sub mn_Import_2_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub mn_Import_2_Click(sender As System.Object, e As System.EventArgs) Handles mn_Import_2.Click
         On Error GoTo SALIR
         Me.DGV_CALIFICACIONALUMNOS.CurrentCell = Me.DGV_CALIFICACIONALUMNOS.Rows(0).Cells(0)
         limpiarTextbox()
@@ -70,7 +70,7 @@ SALIR:
         End If
     End Sub
 
-    Private Sub PictureBox5_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub PictureBox5_Click(sender As System.Object, e As System.EventArgs) Handles PictureBox5.Click
         Try
             ' Failure to open the browser is ignored.
             System.Diagnostics.Process.Start("http://www.taller.example/")

@@ -5,5 +5,5 @@ CREATE TABLE [Maestros III Semestre] (Numero TEXT, Matricula TEXT, [Nombre del A
 CREATE TABLE [Maestros V Semestre] (Numero TEXT, Matricula TEXT, [Nombre del Alumno] TEXT, Semestre TEXT, Grupo TEXT, Maestro TEXT, Materia TEXT, [PRIMER PARCIAL] TEXT, [Asistencia 1] TEXT, [Fecha PRIMER PARCIAL] TEXT, [SEGUNDO PARCIAL] TEXT, [Asistencia 2] TEXT, [Fecha SEGUNDO PARCIAL] TEXT, [TERCER PARCIAL] TEXT, [Asistencia 3] TEXT, [Fecha TERCER PARCIAL] TEXT, [PROMEDIO CALIFICACION] TEXT, [PROMEDIO ASISTENCIAS] TEXT, Turno TEXT);
 CREATE TABLE [Fecha Parciales] ([Fecha Parcial 1] TEXT, [Fecha Parcial 2] TEXT, [Fecha Parcial 3] TEXT, Num TEXT);
 CREATE TABLE Asistencias (Grupo TEXT, Maestro TEXT, Materia TEXT, ASISTENCIA1 TEXT, ASISTENCIA2 TEXT, ASISTENCIA3 TEXT, [Contraseña] TEXT, Folio TEXT);
-INSERT INTO [Fecha Parciales] (Num) VALUES ('1');
-INSERT INTO [Fecha Parciales] (Num) VALUES ('2');
+INSERT INTO [Fecha Parciales] ([Fecha Parcial 1], [Fecha Parcial 2], [Fecha Parcial 3], Num) VALUES ('', '', '', '1');
+INSERT INTO [Fecha Parciales] ([Fecha Parcial 1], [Fecha Parcial 2], [Fecha Parcial 3], Num) VALUES ('', '', '', '2');
