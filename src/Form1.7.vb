@@ -470,11 +470,8 @@ L0:
     Private Sub chk_ExportarT_CheckedChanged(sender As Object, e As EventArgs) Handles chk_ExportarT.CheckedChanged
         If chk_ExportarT.Text = "Exportar Todo" And chk_ExportarT.CheckState = CheckState.Checked Then
             btn_Exportar.Text = "Exportar Todo"
-        Else
-            btn_Exportar.Text = "Exportar"
-        End If
-        'Evaluando con el segundo chk
-        If chk_ExportarT.Text = "Exportar 1 y 2" And chk_ExportarT.CheckState = CheckState.Checked Then
+            'Evaluando con el segundo chk
+        ElseIf chk_ExportarT.Text = "Exportar 1 y 2" And chk_ExportarT.CheckState = CheckState.Checked Then
             btn_Exportar.Text = "Exportar 1 y 2"
         Else
             btn_Exportar.Text = "Exportar"
@@ -486,7 +483,7 @@ L0:
         'Colocar el el cursos en el primer elemeto de la columna 
         DGV_CALIFICACIONALUMNOS.CurrentCell = DGV_CALIFICACIONALUMNOS.Rows.Item(0).Cells(0)
         Call limpiarTextbox()
-        ' The combined imports use Buscar_Datos1y2 and OpenFileTXT2, so the backup check below
+        ' The 1 y 2 import uses Buscar_Datos1y2 and OpenFileTXT2, so the backup check below
         ' reads OpenFileTXT2.
         Call Buscar_Datos1y2()
         'IMPORTAR LOS DATOS
@@ -534,7 +531,7 @@ L0:
         End If
 L0:
         Dim Mensaje As String
-        If OpenFileTXT2.FileName <> "" Then
+        If OpenFileTXT3.FileName <> "" Then
             If cbo_GRUPO.Text = txt_GRUPO.Text And cbo_Docente.Text = txt_Docente.Text And cbo_MATERIA.Text = txt_MATERIA.Text Then
                 Exit Sub
             End If

@@ -22,8 +22,7 @@ Public Class GradeTests
         Dim forma As Form1 = SelectionTests.HastaLaMateria(EnParcial(1), "FISICA")
         forma.DGV_CALIFICACIONALUMNOS.Rows(1).Cells(4).Value = "8"
         forma.DGV_CALIFICACIONALUMNOS.Rows(1).Cells(5).Value = "16"
-        Dim cargar = GetType(Form1).GetMethod("btn_CargarCalificacion_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        Ui.ConModales(Sub() cargar.Invoke(forma, {forma.btn_CargarCalificacion, EventArgs.Empty}))
+        Ui.ConModales(Sub() Ui.Pulsar(forma, "btn_CargarCalificacion"))
 
         Assert.Equal({"9", "8"}, forma.cbo_PromedioGC.Items.Cast(Of String)())
         Assert.Equal({"%90", "%80"}, forma.cbo_AsistenciaGC.Items.Cast(Of String)())

@@ -13,7 +13,7 @@ Module Ui
 
     ''' <summary>
     ''' Runs accion while a timer closes every modal window (MsgBox, ShowDialog) that opens, first
-    ''' handing it to alAbrir when given. Returns the text of each box that was closed.
+    ''' handing it to alAbrir when given. Returns the text of each message box that was closed.
     ''' </summary>
     Function ConModales(ByVal accion As Action, Optional ByVal alAbrir As Action(Of Form) = Nothing) As List(Of String)
         Dim textos As New List(Of String)
@@ -24,7 +24,7 @@ Module Ui
                     If ventana.Modal Then
                         If alAbrir IsNot Nothing Then alAbrir(ventana)
                         Dim campo = ventana.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                        textos.Add(If(campo Is Nothing, ventana.Text, CStr(campo.GetValue(ventana))))
+                        If campo IsNot Nothing Then textos.Add(CStr(campo.GetValue(ventana)))
                         ventana.Close()
                     End If
                 Next
@@ -39,6 +39,11 @@ Module Ui
         End Try
         Return textos
     End Function
+
+    ''' <summary>Runs the Click handler of a button that the design keeps hidden (PerformClick needs it visible).</summary>
+    Sub Pulsar(ByVal forma As Form, ByVal boton As String)
+        forma.GetType().GetMethod(boton & "_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(forma, {Nothing, EventArgs.Empty})
+    End Sub
 
     ''' <summary>Today's date as Form1 writes it in lbl_Fecha.</summary>
     Function Hoy() As String
