@@ -100,13 +100,14 @@ Public Class Fechas_Calificacion
         ' Opens the shared connection here so both updates on Guardar can run on it.
         INICIARCONEXION()
 
-        ' The hidden grid needs at least two rows; row 0 fills the first group's boxes and row 1
-        ' the second, cells in column order Parcial 1, 2, 3.
-        txt_FParcial1.Text = Fecha_ParcialesDataGridView.Rows(0).Cells(0).Value
-        txt_FParcial2.Text = Fecha_ParcialesDataGridView.Rows(0).Cells(1).Value
-        txt_FParcial3.Text = Fecha_ParcialesDataGridView.Rows(0).Cells(2).Value
-        txt_FParcial1_2.Text = Fecha_ParcialesDataGridView.Rows(1).Cells(0).Value
-        txt_FParcial2_1.Text = Fecha_ParcialesDataGridView.Rows(1).Cells(1).Value
-        txt_FParcial3_1.Text = Fecha_ParcialesDataGridView.Rows(1).Cells(2).Value
+        ' The table needs at least two rows; row 0 fills the first group's boxes and row 1 the
+        ' second, in column order Parcial 1, 2, 3. It is read rather than the hidden grid, which
+        ' Mono leaves without rows during the load.
+        txt_FParcial1.Text = MtDataSet.Fecha_Parciales(0).Item(0)
+        txt_FParcial2.Text = MtDataSet.Fecha_Parciales(0).Item(1)
+        txt_FParcial3.Text = MtDataSet.Fecha_Parciales(0).Item(2)
+        txt_FParcial1_2.Text = MtDataSet.Fecha_Parciales(1).Item(0)
+        txt_FParcial2_1.Text = MtDataSet.Fecha_Parciales(1).Item(1)
+        txt_FParcial3_1.Text = MtDataSet.Fecha_Parciales(1).Item(2)
     End Sub
 End Class
