@@ -126,8 +126,9 @@ TERMINARGUARDAR1:
                 Dim buscador As StreamReader
                 buscador = File.OpenText(OpenFileTXT.FileName)
 
-                ' The whole file goes into one text box; the import routines split it from there.
-                txt_InformacionImp.Text = buscador.ReadToEnd
+                ' The whole file goes into one text box, each CrLf reduced to the Cr that the import
+                ' routines split it on.
+                txt_InformacionImp.Text = buscador.ReadToEnd.Replace(vbLf, "")
                 buscador.Close()
                 'Pasamos el contenido a TextBox
 
@@ -166,7 +167,7 @@ TERMINARGUARDAR1:
                 Dim buscador As StreamReader
                 buscador = File.OpenText(OpenFileTXT2.FileName)
 
-                txt_InformacionImp.Text = buscador.ReadToEnd
+                txt_InformacionImp.Text = buscador.ReadToEnd.Replace(vbLf, "")
                 buscador.Close()
                 'Pasamos el contenido a TextBox
 
@@ -199,7 +200,7 @@ TERMINARGUARDAR1:
                 Dim buscador As StreamReader
                 buscador = File.OpenText(OpenFileTXT3.FileName)
 
-                txt_InformacionImp.Text = buscador.ReadToEnd
+                txt_InformacionImp.Text = buscador.ReadToEnd.Replace(vbLf, "")
                 buscador.Close()
                 'Pasamos el contenido a TextBox
 
@@ -260,8 +261,8 @@ TERMINARGUARDAR1:
         txt_MATERIA.Text = Campos(7)
         textParciales = Campos(8)
 
-        ' Split on Cr alone: "a" CrLf "b" CrLf gives "a", Lf + "b" and Lf, so every item after the
-        ' first begins with a line feed. Items are appended to whatever the lists already hold.
+        ' Split on Cr: "a" Cr "b" Cr gives "a", "b" and "". Items are appended to whatever the lists
+        ' already hold.
         cbo_NumC.Items.AddRange(txt_NumC.Text.Split(ControlChars.Cr))
         cbo_NControlC.Items.AddRange(txt_NControlC.Text.Split(ControlChars.Cr))
         cbo_NombreC.Items.AddRange(txt_NombreC.Text.Split(ControlChars.Cr))

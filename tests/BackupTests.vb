@@ -18,9 +18,8 @@ Public Class BackupTests
         Return Path.Combine(Directory.GetCurrentDirectory(), "respaldo" & extension)
     End Function
 
-    ''' <summary>An imported value after the first of its column keeps the line feed of the file's CrLf.</summary>
     Private Shared Function Celda(ByVal forma As Form1, ByVal fila As Integer, ByVal columna As Integer) As String
-        Return Trim(CStr(forma.DGV_CALIFICACIONALUMNOS.Rows(fila).Cells(columna).Value)).Trim(ControlChars.Lf)
+        Return CStr(forma.DGV_CALIFICACIONALUMNOS.Rows(fila).Cells(columna).Value)
     End Function
 
     Private Shared Sub Vaciar(ByVal forma As Form1, ParamArray columnas() As Integer)
@@ -69,8 +68,8 @@ Public Class BackupTests
         Db.Value(Path.Combine(Directory.GetCurrentDirectory(), "mt.dat"), "UPDATE [Maestros I Semestre] SET [PRIMER PARCIAL] = '', [SEGUNDO PARCIAL] = ''")
         Guardar(forma)
         Dim mt As String = Path.Combine(Directory.GetCurrentDirectory(), "mt.dat")
-        Assert.Equal(7.0, Val(Db.Value(mt, "SELECT [PRIMER PARCIAL] FROM [Maestros I Semestre] WHERE Numero = '2'")))
-        Assert.Equal(6.0, Val(Db.Value(mt, "SELECT [SEGUNDO PARCIAL] FROM [Maestros I Semestre] WHERE Numero = '2'")))
+        Assert.Equal("7", Db.Value(mt, "SELECT [PRIMER PARCIAL] FROM [Maestros I Semestre] WHERE Numero = '2'"))
+        Assert.Equal("6", Db.Value(mt, "SELECT [SEGUNDO PARCIAL] FROM [Maestros I Semestre] WHERE Numero = '2'"))
         Assert.Equal("Guardar", forma.chk_Guardar.Text)
     End Sub
 
