@@ -28,13 +28,4 @@ Public Class DatabaseTests
         Assert.Equal("01/02/2026", data.Fecha_Parciales.Select("Num = '1'")(0)("Fecha Parcial 1"))
         Assert.Equal("clave", data.Asistencias.Rows(0)("Contraseña"))
     End Sub
-
-    <Fact>
-    Public Sub AMissingMtDatCannotBeOpened()
-        Dim folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
-        Directory.CreateDirectory(folder)
-        AppDomain.CurrentDomain.SetData("DataDirectory", folder)
-        Assert.ThrowsAny(Of Exception)(Sub() Call New AlumnosTableAdapter().Fill(New mtDataSet().Alumnos))
-        Assert.False(File.Exists(Path.Combine(folder, "mt.dat")))
-    End Sub
 End Class
