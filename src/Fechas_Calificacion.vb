@@ -25,7 +25,10 @@ Public Class Fechas_Calificacion
         End Try
     End Sub
 
-    Private Sub MODIFICANDO_Fechas()
+    ''' <summary>
+    ''' Returns whether the update ran; a failed one has shown its error.
+    ''' </summary>
+    Private Function MODIFICANDO_Fechas() As Boolean
         ' OleDb binds ? placeholders by position, not by name, so the AddWithValue calls must stay
         ' in column order.
         SQL = "UPDATE [Fecha Parciales] SET [Fecha Parcial 1]=?, [Fecha Parcial 2]=?, [Fecha Parcial 3] = ? WHERE Num='1'"
@@ -36,12 +39,14 @@ Public Class Fechas_Calificacion
         commDK.Parameters.AddWithValue("@p3", Me.txt_FParcial3.Text)
         Try
             commDK.ExecuteNonQuery()
+            Return True
         Catch ex As Exception
             MsgBox(Err.Description, MsgBoxStyle.Exclamation, "Control Calificaciones Pelnenia Zalvovo")
+            Return False
         End Try
-    End Sub
+    End Function
 
-    Private Sub MODIFICANDO_Fechas2()
+    Private Function MODIFICANDO_Fechas2() As Boolean
         SQL = "UPDATE [Fecha Parciales] SET [Fecha Parcial 1]=?, [Fecha Parcial 2]=?, [Fecha Parcial 3] = ? WHERE Num='2'"
         commDK.CommandText = SQL
         commDK.Parameters.Clear()
@@ -54,10 +59,12 @@ Public Class Fechas_Calificacion
             ' The connection closes only after this second update, so MODIFICANDO_Fechas must run
             ' first.
             conexDK.Close()
+            Return True
         Catch ex As Exception
             MsgBox(Err.Description, MsgBoxStyle.Exclamation, "Control Calificaciones Pelnenia Zalvovo")
+            Return False
         End Try
-    End Sub
+    End Function
 
 
     Private Sub txt_Password_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles txt_Password.KeyPress
@@ -81,8 +88,8 @@ Public Class Fechas_Calificacion
     End Sub
 
     Private Sub btn_Guardar_Click(sender As System.Object, e As System.EventArgs) Handles btn_Guardar.Click
-        MODIFICANDO_Fechas()
-        MODIFICANDO_Fechas2()
+        ' A failed update keeps the form open with the dates as typed.
+        If Not MODIFICANDO_Fechas() OrElse Not MODIFICANDO_Fechas2() Then Exit Sub
         INICIARCONEXION()
         MsgBox("Se ha Guardado las Nuevas Fechas", 0 & vbInformation, "Control Calificaciones Pelnenia Zalvovo")
         Form1.Show()
@@ -95,6 +102,11 @@ Public Class Fechas_Calificacion
 
     End Sub
 
+    Private Sub Fechas_Calificacion_FormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        ' The connection opened at load, or again after Guardar, is released with the form.
+        conexDK.Close()
+    End Sub
+
     Private Sub Fechas_Calificacion_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Me.Fecha_ParcialesTableAdapter.Fill(Me.MtDataSet.Fecha_Parciales)
         ' Opens the shared connection here so both updates on Guardar can run on it.
@@ -102,12 +114,12 @@ Public Class Fechas_Calificacion
 
         ' The table needs at least two rows; row 0 fills the first group's boxes and row 1 the
         ' second, in column order Parcial 1, 2, 3. It is read rather than the hidden grid, which
-        ' Mono leaves without rows during the load.
-        txt_FParcial1.Text = MtDataSet.Fecha_Parciales(0).Item(0)
-        txt_FParcial2.Text = MtDataSet.Fecha_Parciales(0).Item(1)
-        txt_FParcial3.Text = MtDataSet.Fecha_Parciales(0).Item(2)
-        txt_FParcial1_2.Text = MtDataSet.Fecha_Parciales(1).Item(0)
-        txt_FParcial2_1.Text = MtDataSet.Fecha_Parciales(1).Item(1)
-        txt_FParcial3_1.Text = MtDataSet.Fecha_Parciales(1).Item(2)
+        ' Mono leaves without rows during the load. A blank date reads as empty text.
+        txt_FParcial1.Text = "" & MtDataSet.Fecha_Parciales(0).Item(0)
+        txt_FParcial2.Text = "" & MtDataSet.Fecha_Parciales(0).Item(1)
+        txt_FParcial3.Text = "" & MtDataSet.Fecha_Parciales(0).Item(2)
+        txt_FParcial1_2.Text = "" & MtDataSet.Fecha_Parciales(1).Item(0)
+        txt_FParcial2_1.Text = "" & MtDataSet.Fecha_Parciales(1).Item(1)
+        txt_FParcial3_1.Text = "" & MtDataSet.Fecha_Parciales(1).Item(2)
     End Sub
 End Class

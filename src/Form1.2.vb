@@ -133,19 +133,21 @@ Partial Public Class Form1
         DGV_CALIFICACIONALUMNOS.Columns(12).DefaultCellStyle.BackColor = Color.GreenYellow
     End Sub
     Private Sub Llenado_AsistenciasIII_2()
-        If DGV_CALIFICACIONALUMNOS.Rows(N).Cells(9).Value Is Nothing And DGV_CALIFICACIONALUMNOS.Rows(N).Cells(7).Value Is Nothing And DGV_CALIFICACIONALUMNOS.Rows(N).Cells(5).Value Is Nothing Then
+        ' The first row decides which attendance cells are summed for every row.
+        N = 0
+        If DGV_CALIFICACIONALUMNOS.Rows(N).Cells(9).Value IsNot Nothing And DGV_CALIFICACIONALUMNOS.Rows(N).Cells(7).Value IsNot Nothing And DGV_CALIFICACIONALUMNOS.Rows(N).Cells(5).Value IsNot Nothing Then
             For N = 0 To DGV_CALIFICACIONALUMNOS.Rows.Count - 1
                 DGV_CALIFICACIONALUMNOS.Rows(N).Cells(12).Value = CDbl(DGV_CALIFICACIONALUMNOS.Rows(N).Cells(5).Value) + CDbl(DGV_CALIFICACIONALUMNOS.Rows(N).Cells(7).Value) + CDbl(DGV_CALIFICACIONALUMNOS.Rows(N).Cells(9).Value)
             Next
-        ElseIf DGV_CALIFICACIONALUMNOS.Rows(N).Cells(7).Value Is Nothing And DGV_CALIFICACIONALUMNOS.Rows(N).Cells(5).Value Is Nothing Then
+        ElseIf DGV_CALIFICACIONALUMNOS.Rows(N).Cells(7).Value IsNot Nothing And DGV_CALIFICACIONALUMNOS.Rows(N).Cells(5).Value IsNot Nothing Then
             For N = 0 To DGV_CALIFICACIONALUMNOS.Rows.Count - 1
                 DGV_CALIFICACIONALUMNOS.Rows(N).Cells(12).Value = CDbl(DGV_CALIFICACIONALUMNOS.Rows(N).Cells(5).Value) + CDbl(DGV_CALIFICACIONALUMNOS.Rows(N).Cells(7).Value)
             Next
-        ElseIf DGV_CALIFICACIONALUMNOS.Rows(N).Cells(5).Value Is Nothing Then
+        ElseIf DGV_CALIFICACIONALUMNOS.Rows(N).Cells(5).Value IsNot Nothing Then
             For N = 0 To DGV_CALIFICACIONALUMNOS.Rows.Count - 1
                 DGV_CALIFICACIONALUMNOS.Rows(N).Cells(12).Value = CDbl(DGV_CALIFICACIONALUMNOS.Rows(N).Cells(5).Value)
             Next
-        ElseIf DGV_CALIFICACIONALUMNOS.Rows(N).Cells(9).Value Is Nothing Then
+        ElseIf DGV_CALIFICACIONALUMNOS.Rows(N).Cells(9).Value IsNot Nothing Then
             For N = 0 To DGV_CALIFICACIONALUMNOS.Rows.Count - 1
                 DGV_CALIFICACIONALUMNOS.Rows(N).Cells(12).Value = CDbl(DGV_CALIFICACIONALUMNOS.Rows(N).Cells(9).Value)
             Next
@@ -175,8 +177,10 @@ salir:
         Exit Sub
 ponert:
         For N = 0 To DGV_CALIFICACIONALUMNOS.Rows.Count - 1
-            If DGV_CALIFICACIONALUMNOS.Rows(N).Cells(7).Value Is Nothing Then
-                DGV_CALIFICACIONALUMNOS.Rows(N).Cells(12).Value = CDbl(DGV_CALIFICACIONALUMNOS.Rows(N).Cells(7).Value)
+            ' A row with a second attendance gets it plus the first one, a blank first one
+            ' counting as 0.
+            If IsNumeric(DGV_CALIFICACIONALUMNOS.Rows(N).Cells(7).Value) Then
+                DGV_CALIFICACIONALUMNOS.Rows(N).Cells(12).Value = Val("" & DGV_CALIFICACIONALUMNOS.Rows(N).Cells(5).Value) + CDbl(DGV_CALIFICACIONALUMNOS.Rows(N).Cells(7).Value)
             End If
         Next
        
@@ -207,31 +211,36 @@ ponert:
             DGV_CALIFICACIONALUMNOS.Rows(N).Cells(12).Value = CDbl(DGV_CALIFICACIONALUMNOS.Rows(N).Cells(5).Value) + CDbl(DGV_CALIFICACIONALUMNOS.Rows(N).Cells(7).Value) + CDbl(DGV_CALIFICACIONALUMNOS.Rows(N).Cells(9).Value)
         Next
         Exit Sub
-L0:     On Error GoTo L1
+L0:     On Error GoTo -1
+        On Error GoTo L1
         For N = 0 To DGV_CALIFICACIONALUMNOS.Rows.Count - 1
 
             DGV_CALIFICACIONALUMNOS.Rows(N).Cells(12).Value = CDbl(DGV_CALIFICACIONALUMNOS.Rows(N).Cells(7).Value) + CDbl(DGV_CALIFICACIONALUMNOS.Rows(N).Cells(9).Value)
         Next
         Exit Sub
-L1:     On Error GoTo L2
+L1:     On Error GoTo -1
+        On Error GoTo L2
         For N = 0 To DGV_CALIFICACIONALUMNOS.Rows.Count - 1
 
             DGV_CALIFICACIONALUMNOS.Rows(N).Cells(12).Value = CDbl(DGV_CALIFICACIONALUMNOS.Rows(N).Cells(5).Value) + CDbl(DGV_CALIFICACIONALUMNOS.Rows(N).Cells(9).Value)
         Next
         Exit Sub
-L2:     On Error GoTo L3
+L2:     On Error GoTo -1
+        On Error GoTo L3
         For N = 0 To DGV_CALIFICACIONALUMNOS.Rows.Count - 1
 
             DGV_CALIFICACIONALUMNOS.Rows(N).Cells(12).Value = CDbl(DGV_CALIFICACIONALUMNOS.Rows(N).Cells(5).Value) + CDbl(DGV_CALIFICACIONALUMNOS.Rows(N).Cells(7).Value)
         Next
         Exit Sub
-L3:     On Error GoTo L4
+L3:     On Error GoTo -1
+        On Error GoTo L4
         For N = 0 To DGV_CALIFICACIONALUMNOS.Rows.Count - 1
 
             DGV_CALIFICACIONALUMNOS.Rows(N).Cells(12).Value = CDbl(DGV_CALIFICACIONALUMNOS.Rows(N).Cells(5).Value)
         Next
         Exit Sub
-L4:     On Error GoTo L5
+L4:     On Error GoTo -1
+        On Error GoTo L5
         For N = 0 To DGV_CALIFICACIONALUMNOS.Rows.Count - 1
 
             DGV_CALIFICACIONALUMNOS.Rows(N).Cells(12).Value = CDbl(DGV_CALIFICACIONALUMNOS.Rows(N).Cells(7).Value)
@@ -250,14 +259,14 @@ L5:     On Error GoTo L5
     ''' </summary>
     Private Sub GUARDANDO_Calificaciones()
         'GUARDANDO CALIFICACIONES
-        For N = 0 To cbo_NumC.Items.Count - 1
-            ' The combo lists are parallel, indexed by N. Each one must hold at least as many
-            ' items as cbo_NumC, or Items(N) throws.
-            SQL = "INSERT INTO [Maestros I Semestre] ([PRIMER PARCIAL], [Asistencia 1], [Fecha PRIMER PARCIAL], [SEGUNDO PARCIAL], [Asistencia 2], [Fecha SEGUNDO PARCIAL], [TERCER PARCIAL], [Asistencia 3], [Fecha TERCER PARCIAL], [PROMEDIO CALIFICACION], [PROMEDIO ASISTENCIAS]) VALUES ('" & TEXTO_SQL(cbo_PParcialC.Items(N)) & "','" & TEXTO_SQL(cbo_APParcialC.Items(N)) & "','" & TEXTO_SQL(lbl_Fecha.Text) & "','" & TEXTO_SQL(cbo_SParcialC.Items(N)) & "','" & TEXTO_SQL(cbo_ASParcialC.Items(N)) & "','" & TEXTO_SQL(lbl_Fecha.Text) & "','" & TEXTO_SQL(cbo_TParcialC.Items(N)) & "','" & TEXTO_SQL(cbo_ATParcialC.Items(N)) & "','" & TEXTO_SQL(lbl_Fecha.Text) & "','" & TEXTO_SQL(cbo_PromedioGC.Items(N)) & "','" & TEXTO_SQL(cbo_AsistenciaGC.Items(N)) & "')"
-            commDK.CommandText = SQL
-        Next
         Try
-            commDK.ExecuteNonQuery()
+            For N = 0 To cbo_NumC.Items.Count - 1
+                ' The combo lists are parallel, indexed by N. Each one must hold at least as many
+                ' items as cbo_NumC, or Items(N) throws.
+                SQL = "INSERT INTO [Maestros I Semestre] ([PRIMER PARCIAL], [Asistencia 1], [Fecha PRIMER PARCIAL], [SEGUNDO PARCIAL], [Asistencia 2], [Fecha SEGUNDO PARCIAL], [TERCER PARCIAL], [Asistencia 3], [Fecha TERCER PARCIAL], [PROMEDIO CALIFICACION], [PROMEDIO ASISTENCIAS]) VALUES ('" & TEXTO_SQL(cbo_PParcialC.Items(N)) & "','" & TEXTO_SQL(cbo_APParcialC.Items(N)) & "','" & TEXTO_SQL(lbl_Fecha.Text) & "','" & TEXTO_SQL(cbo_SParcialC.Items(N)) & "','" & TEXTO_SQL(cbo_ASParcialC.Items(N)) & "','" & TEXTO_SQL(lbl_Fecha.Text) & "','" & TEXTO_SQL(cbo_TParcialC.Items(N)) & "','" & TEXTO_SQL(cbo_ATParcialC.Items(N)) & "','" & TEXTO_SQL(lbl_Fecha.Text) & "','" & TEXTO_SQL(cbo_PromedioGC.Items(N)) & "','" & TEXTO_SQL(cbo_AsistenciaGC.Items(N)) & "')"
+                commDK.CommandText = SQL
+                commDK.ExecuteNonQuery()
+            Next
             MsgBox("La Calificacion se ha Actualizado, debe Importar el Archivo para enviarlos al Departamento de SERVICIOS ESCOLARES", 0 + 64, TITULO)
             conexDK.Close()
         Catch ex As Exception

@@ -32,9 +32,9 @@ Partial Public Class Form1
         cbo_FiltroDocente2.Items.Clear()
         '-------------------(I)---------------------
         For N = 0 To cbo_filtroMateria.Items.Count - 1
-            ' cbo_MaestroAI is indexed with the count of cbo_filtroMateria, so both must have the
-            ' same order and length.
-            If cbo_Docente.Text = cbo_MaestroAI.Items.Item(N) Then
+            ' cbo_FiltroDocente and cbo_filtroMateria are filled together for the group, so index
+            ' N names the teacher of subject N.
+            If cbo_Docente.Text = cbo_FiltroDocente.Items.Item(N) Then
                 cbo_FiltroMateria2.Items.Add(cbo_filtroMateria.Items.Item(N))
                 cbo_FiltroDocente2.Items.Add(cbo_FiltroDocente.Items.Item(N))
             End If
@@ -44,9 +44,10 @@ Partial Public Class Form1
     '________________OBTENIENDO LISTA______________________
     '______________________________________________________
     Private Sub SELECCION_LISTAS()
-        ' Only these two lists are cleared here, and the semester routines only add to them.
+        ' The three parallel lists are cleared here, and the semester routines only add to them.
         cbo_FiltroDocente.Items.Clear()
         cbo_FiltroGrupo.Items.Clear()
+        cbo_filtroMateria.Items.Clear()
         Dim ENCONTRAR As Boolean = True
         ' Groups are checked by semester, first, then third, then fifth. ENCONTRAR skips the later
         ' checks once a group has matched.
@@ -134,7 +135,7 @@ Partial Public Class Form1
             txt_PromedioGC.Text = txt_PromedioGC.Text & vbNewLine & Format(resultado, "##")
             AsistenciaRT = CDbl(cbo_APParcialC.Items.Item(N)) / txt_asistencia1.Text
             cbo_AsistenciaGC.Items.Add(Format(AsistenciaRT, "%##"))
-            txt_AsistenciaGC.Text = txt_AsistenciaGC.Text & vbNewLine & Format(AsistenciaRT, "##")
+            txt_AsistenciaGC.Text = txt_AsistenciaGC.Text & vbNewLine & Format(AsistenciaRT, "%##")
         Next
     End Sub
     Private Sub PromedioGeneralCalificacion2PARCIALImp()
@@ -147,7 +148,7 @@ Partial Public Class Form1
             txt_PromedioGC.Text = txt_PromedioGC.Text & vbNewLine & Format(resultado, "##")
             AsistenciaRT = CDbl(cbo_ASParcialC.Items.Item(N)) / txt_asistencia2.Text
             cbo_AsistenciaGC.Items.Add(Format(AsistenciaRT, "%##"))
-            txt_AsistenciaGC.Text = txt_AsistenciaGC.Text & vbNewLine & Format(AsistenciaRT, "##")
+            txt_AsistenciaGC.Text = txt_AsistenciaGC.Text & vbNewLine & Format(AsistenciaRT, "%##")
         Next
     End Sub
     Private Sub PromedioGeneralCalificacion3PARCIALImp()
@@ -159,7 +160,7 @@ Partial Public Class Form1
             txt_PromedioGC.Text = txt_PromedioGC.Text & vbNewLine & Format(resultado, "##")
             AsistenciaRT = CDbl(cbo_ATParcialC.Items.Item(N)) / txt_asistencia3.Text
             cbo_AsistenciaGC.Items.Add(Format(AsistenciaRT, "%##"))
-            txt_AsistenciaGC.Text = txt_AsistenciaGC.Text & vbNewLine & Format(AsistenciaRT, "##")
+            txt_AsistenciaGC.Text = txt_AsistenciaGC.Text & vbNewLine & Format(AsistenciaRT, "%##")
         Next
     End Sub
     Private Sub PromedioGeneralCalificacion1y2PARCIALImp()
@@ -173,7 +174,7 @@ Partial Public Class Form1
             ' partials summed here.
             AsistenciaRT = (CDbl(cbo_APParcialC.Items.Item(N)) + CDbl(cbo_ASParcialC.Items.Item(N))) / txt_AsistenciaGral.Text
             cbo_AsistenciaGC.Items.Add(Format(AsistenciaRT, "%##"))
-            txt_AsistenciaGC.Text = txt_AsistenciaGC.Text & vbNewLine & Format(AsistenciaRT, "##")
+            txt_AsistenciaGC.Text = txt_AsistenciaGC.Text & vbNewLine & Format(AsistenciaRT, "%##")
         Next
     End Sub
     Private Sub PromedioGeneralCalificacion1al3PARCIALImp()
@@ -185,7 +186,7 @@ Partial Public Class Form1
             txt_PromedioGC.Text = txt_PromedioGC.Text & vbNewLine & Format(resultado, "##")
             AsistenciaRT = (CDbl(cbo_APParcialC.Items.Item(N)) + CDbl(cbo_ASParcialC.Items.Item(N)) + CDbl(cbo_ATParcialC.Items.Item(N))) / txt_AsistenciaGral.Text
             cbo_AsistenciaGC.Items.Add(Format(AsistenciaRT, "%##"))
-            txt_AsistenciaGC.Text = txt_AsistenciaGC.Text & vbNewLine & Format(AsistenciaRT, "##")
+            txt_AsistenciaGC.Text = txt_AsistenciaGC.Text & vbNewLine & Format(AsistenciaRT, "%##")
         Next
     End Sub
     '________________________
@@ -194,7 +195,7 @@ Partial Public Class Form1
     Private Sub Asistencias_por_Grupo()
         ' Quotes are doubled so a name containing an apostrophe stays inside its string literal in
         ' the filter expression.
-        Fil = String.Format("Maestro LIKE '" & cbo_Docente.Text.Replace("'", "''") & "' And Grupo LIKE '" & cbo_GRUPO.Text.Replace("'", "''") & "' And Materia LIKE '" & cbo_MATERIA.Text.Replace("'", "''") & "'")
+        Fil = "Maestro LIKE '" & cbo_Docente.Text.Replace("'", "''") & "' And Grupo LIKE '" & cbo_GRUPO.Text.Replace("'", "''") & "' And Materia LIKE '" & cbo_MATERIA.Text.Replace("'", "''") & "'"
         AsistenciasBindingSource.Filter = Fil
         ' Reading Rows(0) requires the filter to match at least one row, or this throws. Cells 3
         ' to 5 hold the session totals of the first to third partial.

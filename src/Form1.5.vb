@@ -35,18 +35,20 @@ Partial Public Class Form1
     ''' later field on import.
     ''' </summary>
     Private Sub GUARDAR_DATOS1Parcial()
-        ' Any error from the dialog, FileOpen or Write jumps to the end label with no message. The
-        ' ShowDialog result is not checked.
+        ' A cancelled dialog writes nothing. An error from FileOpen or Write jumps to the end
+        ' label, which closes the file and shows the error.
         On Error GoTo TERMINARGUARDAR1
-        SaveFileDialog1.ShowDialog()
+        If SaveFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         ' Output mode replaces any existing content of the file.
         FileOpen(1, SaveFileDialog1.FileName, OpenMode.Output)
         ' Write encloses the string in quotation marks; the Buscar_ routines trim them off before
         ' the text is split.
         Write(1, txt_NumC.Text + "-" + txt_NControlC.Text + "-" + txt_NombreC.Text + "-" + txt_PParcialC.Text + "-" + txt_APParcialC.Text + "-" + txt_GRUPO.Text + "-" + txt_Docente.Text + "-" + txt_MATERIA.Text + "-PARCIAL 1")
         FileClose(1)
-
+        Exit Sub
 TERMINARGUARDAR1:
+        FileClose(1)
+        MsgBox(Err.Description, MsgBoxStyle.Exclamation, TITULO)
     End Sub
 
     ''' <summary>
@@ -55,12 +57,14 @@ TERMINARGUARDAR1:
     ''' </summary>
     Private Sub GUARDAR_DATOS2Parciales()
         On Error GoTo TERMINARGUARDAR1
-        SaveFileDialog1.ShowDialog()
+        If SaveFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         FileOpen(1, SaveFileDialog1.FileName, OpenMode.Output)
         Write(1, txt_NumC.Text + "-" + txt_NControlC.Text + "-" + txt_NombreC.Text + "-" + txt_SParcialC.Text + "-" + txt_ASParcialC.Text + "-" + txt_GRUPO.Text + "-" + txt_Docente.Text + "-" + txt_MATERIA.Text + "-PARCIAL 2")
         FileClose(1)
-
+        Exit Sub
 TERMINARGUARDAR1:
+        FileClose(1)
+        MsgBox(Err.Description, MsgBoxStyle.Exclamation, TITULO)
     End Sub
 
     ''' <summary>
@@ -69,12 +73,14 @@ TERMINARGUARDAR1:
     ''' </summary>
     Private Sub GUARDAR_DATOS3Parciales()
         On Error GoTo TERMINARGUARDAR1
-        SaveFileDialog1.ShowDialog()
+        If SaveFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         FileOpen(1, SaveFileDialog1.FileName, OpenMode.Output)
         Write(1, txt_NumC.Text + "-" + txt_NControlC.Text + "-" + txt_NombreC.Text + "-" + txt_TParcialC.Text + "-" + txt_ATParcialC.Text + "-" + txt_GRUPO.Text + "-" + txt_Docente.Text + "-" + txt_MATERIA.Text + "-PARCIAL 3")
         FileClose(1)
-
+        Exit Sub
 TERMINARGUARDAR1:
+        FileClose(1)
+        MsgBox(Err.Description, MsgBoxStyle.Exclamation, TITULO)
     End Sub
 
     ''' <summary>
@@ -117,8 +123,10 @@ TERMINARGUARDAR1:
         Next
     End Sub
     Private Sub Buscar_Datos()
-        ' Cleared first so a cancelled dialog leaves the name empty and the read below is skipped.
+        ' Cleared first so a cancelled dialog leaves the name and the text empty, and the read
+        ' and the trim below are skipped.
         OpenFileTXT.FileName = ""
+        txt_InformacionImp.Text = ""
         'Mostramos y Accedemos a Buscar archivos 
         OpenFileTXT.ShowDialog()
         If (OpenFileTXT.FileName <> "") Then
@@ -140,8 +148,7 @@ TERMINARGUARDAR1:
         End If
 
         Dim Lon As Integer
-        ' Runs whether or not a file was read, so after a cancel it trims the text already in the
-        ' box again.
+        ' After a cancel the box is empty, so nothing is trimmed.
         Lon = Len(Me.txt_InformacionImp.Text)
 
         'Ordenar contenido del TextBox
@@ -160,6 +167,7 @@ TERMINARGUARDAR1:
     ''' </summary>
     Private Sub Buscar_Datos1y2()
         OpenFileTXT2.FileName = ""
+        txt_InformacionImp.Text = ""
         'Mostramos y Accedemos a Buscar archivos 
         OpenFileTXT2.ShowDialog()
         If (OpenFileTXT2.FileName <> "") Then
@@ -193,6 +201,7 @@ TERMINARGUARDAR1:
     ''' </summary>
     Private Sub Buscar_Datos1al3()
         OpenFileTXT3.FileName = ""
+        txt_InformacionImp.Text = ""
         'Mostramos y Accedemos a Buscar archivos 
         OpenFileTXT3.ShowDialog()
         If (OpenFileTXT3.FileName <> "") Then
@@ -424,8 +433,8 @@ TERMINARGUARDAR1:
         cbo_NumC.Items.RemoveAt(cbo_NumC.Items.Count - 1)
         cbo_NControlC.Items.RemoveAt(cbo_NControlC.Items.Count - 1)
         cbo_NombreC.Items.RemoveAt(cbo_NombreC.Items.Count - 1)
-        cbo_PParcialC.Items.RemoveAt(cbo_SParcialC.Items.Count - 1)
-        cbo_APParcialC.Items.RemoveAt(cbo_ASParcialC.Items.Count - 1)
+        cbo_PParcialC.Items.RemoveAt(cbo_PParcialC.Items.Count - 1)
+        cbo_APParcialC.Items.RemoveAt(cbo_APParcialC.Items.Count - 1)
         cbo_SParcialC.Items.RemoveAt(cbo_SParcialC.Items.Count - 1)
         cbo_ASParcialC.Items.RemoveAt(cbo_ASParcialC.Items.Count - 1)
     End Sub
@@ -486,8 +495,8 @@ TERMINARGUARDAR1:
         cbo_NumC.Items.RemoveAt(cbo_NumC.Items.Count - 1)
         cbo_NControlC.Items.RemoveAt(cbo_NControlC.Items.Count - 1)
         cbo_NombreC.Items.RemoveAt(cbo_NombreC.Items.Count - 1)
-        cbo_PParcialC.Items.RemoveAt(cbo_SParcialC.Items.Count - 1)
-        cbo_APParcialC.Items.RemoveAt(cbo_ASParcialC.Items.Count - 1)
+        cbo_PParcialC.Items.RemoveAt(cbo_PParcialC.Items.Count - 1)
+        cbo_APParcialC.Items.RemoveAt(cbo_APParcialC.Items.Count - 1)
         cbo_SParcialC.Items.RemoveAt(cbo_SParcialC.Items.Count - 1)
         cbo_ASParcialC.Items.RemoveAt(cbo_ASParcialC.Items.Count - 1)
         cbo_TParcialC.Items.RemoveAt(cbo_TParcialC.Items.Count - 1)

@@ -115,15 +115,18 @@ e:
 
     Private Sub GUARDAR_DATOS1y2Parciales()
         On Error GoTo e
-        SaveFileDialog2.ShowDialog()
-        ' The dialog result is ignored. An empty file name makes FileOpen fail and jump to e
-        ' without writing.
+        ' A cancelled dialog writes nothing. An error from FileOpen or Write jumps to e, which
+        ' closes the file and shows the error.
+        If SaveFileDialog2.ShowDialog() <> DialogResult.OK Then Exit Sub
         FileOpen(1, SaveFileDialog2.FileName, OpenMode.Output)
         ' Write wraps the whole line in double quotes. Fields are joined by "-" and end with the
         ' term tag. File number 1 is fixed, so only one such file can be open at once.
         Write(1, txt_NumC.Text & "-" & txt_NControlC.Text & "-" & txt_NombreC.Text & "-" & txt_PParcialC.Text & "-" & txt_APParcialC.Text & "-" & txt_SParcialC.Text & "-" & txt_ASParcialC.Text & "-" & txt_GRUPO.Text & "-" & txt_Docente.Text & "-" & txt_MATERIA.Text & "-PARCIAL 2")
         FileClose(1)
+        Exit Sub
 e:
+        FileClose(1)
+        MsgBox(Err.Description, MsgBoxStyle.Exclamation, TITULO)
     End Sub
 
     Private Sub ValidarParcial1al3()
@@ -171,11 +174,14 @@ e:
 
     Private Sub GUARDAR_DATOS1al3Parciales()
         On Error GoTo e
-        SaveFileDialog3.ShowDialog()
+        If SaveFileDialog3.ShowDialog() <> DialogResult.OK Then Exit Sub
         FileOpen(1, SaveFileDialog3.FileName, OpenMode.Output)
         Write(1, txt_NumC.Text & "-" & txt_NControlC.Text & "-" & txt_NombreC.Text & "-" & txt_PParcialC.Text & "-" & txt_APParcialC.Text & "-" & txt_SParcialC.Text & "-" & txt_ASParcialC.Text & "-" & txt_TParcialC.Text & "-" & txt_ATParcialC.Text & "-" & txt_GRUPO.Text & "-" & txt_Docente.Text & "-" & txt_MATERIA.Text & "-PARCIAL 3")
         FileClose(1)
+        Exit Sub
 e:
+        FileClose(1)
+        MsgBox(Err.Description, MsgBoxStyle.Exclamation, TITULO)
     End Sub
 
     Private Sub LlenandoTextboxResumido()
@@ -319,11 +325,11 @@ e:
 
         ' Today's date is checked against column 0 (Parcial 1), then column 1 and column 2 of
         ' Fecha_Parciales. The first match jumps to siguiente4, so an earlier term wins if a date
-        ' appears twice. An error while reading a row jumps to the next label and skips the rest
-        ' of that column.
+        ' appears twice. A blank cell reads as empty text. An error while reading a row jumps to
+        ' the next label and skips the rest of that column.
         On Error GoTo Siguiente
         For N = 0 To Fecha_ParcialesDataGridView.Rows.Count - 1
-            If Fecha_ParcialesDataGridView.Rows.Item(N).Cells.Item(0).Value = lbl_Fecha.Text Then
+            If "" & Fecha_ParcialesDataGridView.Rows.Item(N).Cells.Item(0).Value = lbl_Fecha.Text Then
                 txt_Parciales.Text = "PARCIAL 1"
                 mn_Importar1.Visible = True
                 mn_Importar1.Enabled = False
@@ -335,7 +341,7 @@ Siguiente:
 
         '''''''''''''''4 de marzo de 2014 2 20 AM
         For N = 0 To Fecha_ParcialesDataGridView.Rows.Count - 1
-            If Fecha_ParcialesDataGridView.Rows.Item(N).Cells.Item(1).Value = lbl_Fecha.Text Then
+            If "" & Fecha_ParcialesDataGridView.Rows.Item(N).Cells.Item(1).Value = lbl_Fecha.Text Then
                 txt_Parciales.Text = "PARCIAL 2"
                 mn_importar2.Visible = True
                 mn_importar2.Enabled = False
@@ -352,7 +358,7 @@ Siguiente:
 siguiente2:
         On Error GoTo siguiente3
         For N = 0 To Fecha_ParcialesDataGridView.Rows.Count - 1
-            If Fecha_ParcialesDataGridView.Rows.Item(N).Cells.Item(2).Value = lbl_Fecha.Text Then
+            If "" & Fecha_ParcialesDataGridView.Rows.Item(N).Cells.Item(2).Value = lbl_Fecha.Text Then
                 txt_Parciales.Text = "PARCIAL 3"
                 mn_importar3.Visible = True
                 mn_importar3.Enabled = False

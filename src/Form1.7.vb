@@ -4,9 +4,9 @@ Partial Public Class Form1
 #Region "METODOS DE LOS BOTONES"
 
     Private Sub btn_Guardar_Click(sender As Object, e As EventArgs) Handles btn_Guardar.Click
-        ' Any runtime error jumps to L1, skipping the refresh but still resetting the controls.
-        ' Only the Verificacion exit below bypasses that reset.
-        On Error GoTo L1
+        ' Any runtime error jumps to L2, which shows it and leaves the controls as they were, as
+        ' the Verificacion exit below does.
+        On Error GoTo L2
         'MODIFICANDOLA PARCIAL
         ' Llamada a la funcion
         Call limpiarTextbox()
@@ -83,7 +83,7 @@ Partial Public Class Form1
             'MODIFICANDO VARIOS PARCIALES
             If txt_Parciales.Text = "PARCIAL 3" Then
                 'Verificar su asistencia de cada parcial
-                If txt_asistencia2.Text = "" Then txt_asistencia2.Text = 0
+                If txt_asistencia3.Text = "" Then txt_asistencia3.Text = 0
                 Call TotalAsistenciasParcial3()
                 'Modificando los datos del parcial 1
                 Call MODIFICANDO_Calificaciones_PARCIAL1al3()
@@ -107,8 +107,8 @@ L0:
         Label18.Text = Maestros_V_SemestreDataGridView.Rows.Count
         'Colocar normal
 L1:
-        ' This is reached after both success and error. It locks the inputs, unchecks the save box
-        ' and returns the save mode to "Guardar", so a multi-period mode lasts for one save only.
+        ' This is reached after a save. It locks the inputs, unchecks the save box and returns the
+        ' save mode to "Guardar", so a multi-period mode lasts for one save only.
         btn_Guardar.Enabled = False
         chk_Guardar.CheckState = CheckState.Unchecked
         chk_Guardar.Text = "Guardar"
@@ -134,6 +134,9 @@ L1:
         ' Colocar termino
 
         Call ValidarParcial1y2()
+        Exit Sub
+L2:
+        MsgBox(Err.Description, MsgBoxStyle.Exclamation, TITULO)
     End Sub
 
     Private Sub chk_Mostrar_CheckedChanged(sender As Object, e As EventArgs) Handles chk_Mostrar.CheckedChanged
@@ -187,6 +190,8 @@ L1:
     End Sub
 
     Private Sub btn_Exportar_Click(sender As Object, e As EventArgs) Handles btn_Exportar.Click
+        ' The EXPORTAR routines append to the column boxes, which an import may have filled.
+        Call limpiarTextbox()
         Call PREPARARGUARDAR()
 
         ' Unchecked exports only the current period. Each export is followed by the matching

@@ -16,9 +16,9 @@ Partial Public Class Form1
     Friend WithEvents Materia As System.Windows.Forms.DataGridViewTextBoxColumn
 
     Private Sub mn_Import_1_Click(sender As System.Object, e As System.EventArgs) Handles mn_Import_1.Click
-        ' Any error, including an empty grid at Rows(0), jumps to SALIR and skips the
-        ' recalculation.
-        On Error GoTo SALIR
+        ' Any error, including an empty grid at Rows(0), jumps to AVISO, which skips the
+        ' recalculation and shows the error.
+        On Error GoTo AVISO
         Me.DGV_CALIFICACIONALUMNOS.CurrentCell = Me.DGV_CALIFICACIONALUMNOS.Rows(0).Cells(0)
         limpiarTextbox()
         Buscar_Datos()
@@ -29,7 +29,10 @@ Partial Public Class Form1
             PromedioGeneralCalificacion1ParcialImp()
             CARGAR_DATAGRIDVIEW()
             Buscar_ValorAltoParcial1()
-' SALIR sits inside the If so the error path still reaches the backup-owner check.
+            GoTo SALIR
+AVISO:
+            MsgBox(Err.Description, MsgBoxStyle.Exclamation, TITULO)
+' AVISO and SALIR sit inside the If so the error path still reaches the backup-owner check.
 SALIR:
         End If
         ' An empty file name means no backup was opened, so there is nothing to warn about.
@@ -47,7 +50,7 @@ SALIR:
     End Sub
 
     Private Sub mn_Import_2_Click(sender As System.Object, e As System.EventArgs) Handles mn_Import_2.Click
-        On Error GoTo SALIR
+        On Error GoTo AVISO
         Me.DGV_CALIFICACIONALUMNOS.CurrentCell = Me.DGV_CALIFICACIONALUMNOS.Rows(0).Cells(0)
         limpiarTextbox()
         Buscar_Datos()
@@ -57,6 +60,9 @@ SALIR:
             PromedioGeneralCalificacion2PARCIALImp()
             CARGAR_DATAGRIDVIEW2()
             Buscar_ValorAltoParcial2()
+            GoTo SALIR
+AVISO:
+            MsgBox(Err.Description, MsgBoxStyle.Exclamation, TITULO)
 SALIR:
         End If
         If Me.OpenFileTXT.FileName <> "" Then

@@ -356,7 +356,7 @@ Comienzo:
         ' Doubling single quotes keeps the text inside the quoted literal, so ab'c becomes
         ' 'ab''c'. With no wildcard in the text, LIKE acts as an exact match, but a * or % typed
         ' into the box works as a wildcard.
-        Fil = String.Format("Semestre LIKE '" & cbo_SEMESTRE.Text.Replace("'", "''") & "'")
+        Fil = "Semestre LIKE '" & cbo_SEMESTRE.Text.Replace("'", "''") & "'"
         ' The same expression goes to all three sources, so each of them must have a Semestre
         ' column.
         Maestros_I_SemestreBindingSource.Filter = Fil
@@ -371,7 +371,7 @@ Comienzo:
     Private Sub Busqueda_Filtro_DocenteYGrupo()
         ' This replaces any semester filter rather than adding to it. An empty cbo_GRUPO yields
         ' LIKE '', which matches only rows with an empty Grupo.
-        Fil = String.Format("Maestro LIKE '" & cbo_Docente.Text.Replace("'", "''") & "' And Grupo LIKE '" & cbo_GRUPO.Text.Replace("'", "''") & "'")
+        Fil = "Maestro LIKE '" & cbo_Docente.Text.Replace("'", "''") & "' And Grupo LIKE '" & cbo_GRUPO.Text.Replace("'", "''") & "'"
         Maestros_I_SemestreBindingSource.Filter = Fil
         Maestros_III_SemestreBindingSource.Filter = Fil
         Maestros_V_SemestreBindingSource.Filter = Fil

@@ -9,9 +9,19 @@ Public Class BackupTests
         Ui.ConModales(Sub() forma.btn_Guardar.PerformClick())
     End Sub
 
-    ''' <summary>Runs accion while the file dialog that opens is given archivo.</summary>
+    ''' <summary>Runs accion while archivo is typed into the file dialog that opens and its Save or Open button pressed.</summary>
     Private Shared Function ConArchivo(ByVal dialogo As FileDialog, ByVal archivo As String, ByVal accion As Action) As List(Of String)
-        Return Ui.ConModales(accion, Sub(ventana) dialogo.FileName = archivo)
+        Return Ui.ConModales(accion, Sub(ventana)
+                                         If ventana IsNot Campo(GetType(CommonDialog), dialogo, "form") Then Exit Sub
+                                         ventana.DialogResult = DialogResult.None
+                                         CType(Campo(GetType(FileDialog), dialogo, "fileNameComboBox"), ComboBox).Text = archivo
+                                         CType(Campo(GetType(FileDialog), dialogo, "openSaveButton"), Button).PerformClick()
+                                     End Sub)
+    End Function
+
+    ''' <summary>A control of Mono's file dialog.</summary>
+    Private Shared Function Campo(ByVal tipo As Type, ByVal dialogo As FileDialog, ByVal nombre As String) As Object
+        Return tipo.GetField(nombre, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(dialogo)
     End Function
 
     Private Shared Function Archivo(ByVal extension As String) As String
@@ -32,12 +42,14 @@ Public Class BackupTests
 
     <Fact>
     Public Sub APartial1BackupIsExportedAndImportedBack()
+        Dim respaldo As String = """1" & vbCrLf & "2" & vbCrLf & "-101" & vbCrLf & "102" & vbCrLf & "-ANA" & vbCrLf & "EVA" & vbCrLf & "-9" & vbCrLf & "7" & vbCrLf & "-18" & vbCrLf & "15" & vbCrLf & "-1A-PEREZ-FISICA-PARCIAL 1"""
         Dim forma As Form1 = EnParcial(1)
         forma.txt_asistencia1.Text = "20"
         Guardar(forma)
         ConArchivo(forma.SaveFileDialog1, Archivo(".imp"), Sub() forma.btn_Exportar.PerformClick())
-        Assert.Equal("""1" & vbCrLf & "2" & vbCrLf & "-101" & vbCrLf & "102" & vbCrLf & "-ANA" & vbCrLf & "EVA" & vbCrLf & "-9" & vbCrLf & "7" & vbCrLf & "-18" & vbCrLf & "15" & vbCrLf & "-1A-PEREZ-FISICA-PARCIAL 1""", File.ReadAllText(Archivo(".imp")).TrimEnd(","c, ControlChars.Cr, ControlChars.Lf))
+        Assert.Equal(respaldo, File.ReadAllText(Archivo(".imp")).TrimEnd(","c, ControlChars.Cr, ControlChars.Lf))
 
+        Guardar(forma)
         Vaciar(forma, 4, 5, 10, 11)
         Dim textos = ConArchivo(forma.OpenFileTXT, Archivo(".imp"), Sub() forma.mn_Importar1.PerformClick())
         Assert.Empty(textos)
@@ -45,6 +57,24 @@ Public Class BackupTests
         Assert.Equal("15", Celda(forma, 1, 5))
         Assert.Equal("7", Celda(forma, 1, 10))
         Assert.Equal("%75", Celda(forma, 1, 11))
+
+        ' Exported after the import, each student is written once.
+        ConArchivo(forma.SaveFileDialog1, Archivo("2.imp"), Sub() forma.btn_Exportar.PerformClick())
+        Assert.Equal(respaldo, File.ReadAllText(Archivo("2.imp")).TrimEnd(","c, ControlChars.Cr, ControlChars.Lf))
+    End Sub
+
+    <Fact>
+    Public Sub ACancelledExportWritesNothingAndAFailedOneIsReported()
+        Dim forma As Form1 = EnParcial(1)
+        Guardar(forma)
+        ConArchivo(forma.SaveFileDialog1, Archivo(".imp"), Sub() forma.btn_Exportar.PerformClick())
+        File.WriteAllText(Archivo(".imp"), "anterior")
+        Guardar(forma)
+        Assert.Empty(Ui.ConModales(Sub() forma.btn_Exportar.PerformClick()))
+        Assert.Equal("anterior", File.ReadAllText(Archivo(".imp")))
+
+        Guardar(forma)
+        Assert.Single(ConArchivo(forma.SaveFileDialog1, "/proc/respaldo.imp", Sub() forma.btn_Exportar.PerformClick()))
     End Sub
 
     <Fact>
@@ -102,6 +132,10 @@ Public Class BackupTests
         Assert.Equal("9", Celda(forma, 0, 4))
         Assert.Empty(forma.cbo_NumC.Items)
         Assert.False(forma.btn_Guardar.Enabled)
+
+        ' Seleccionar again, cancelled: nothing of the earlier file comes back.
+        Assert.Empty(Ui.ConModales(Sub() Ui.Pulsar(forma, "btn_Seleccionar")))
+        Assert.Equal("9", Celda(forma, 0, 4))
     End Sub
 
     <Fact>

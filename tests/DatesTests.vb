@@ -1,6 +1,7 @@
 Public Class DatesTests
     Private Shared Function AbrirFechas() As Fechas_Calificacion
-        Dim forma As Form1 = Ui.Abrir(SelectionTests.Datos & "UPDATE [Fecha Parciales] SET [Fecha Parcial 1] = '01/02/2026', [Fecha Parcial 2] = '01/03/2026', [Fecha Parcial 3] = '01/04/2026' WHERE Num = '1';")
+        Dim forma As Form1 = Ui.Abrir(SelectionTests.Datos & "UPDATE [Fecha Parciales] SET [Fecha Parcial 1] = '01/02/2026', [Fecha Parcial 2] = '01/03/2026', [Fecha Parcial 3] = '01/04/2026' WHERE Num = '1';" &
+                                         "UPDATE [Fecha Parciales] SET [Fecha Parcial 3] = NULL WHERE Num = '2';")
         CalificacionMaestros.My.MyProject.Forms.Fechas_Calificacion = Nothing
         forma.mn_fechas.PerformClick()
         Assert.True(forma.IsDisposed)
@@ -22,10 +23,15 @@ Public Class DatesTests
 
         fechas.txt_FParcial3.Text = Ui.Hoy()
         fechas.txt_FParcial1_2.Text = "05/05/2026"
+        ' A failed update is shown and keeps the dialog open.
+        Dim mt As String = Path.Combine(Directory.GetCurrentDirectory(), "mt.dat")
+        Db.Value(mt, "ALTER TABLE [Fecha Parciales] RENAME TO Fechas")
+        Assert.DoesNotContain("Se ha Guardado las Nuevas Fechas", Ui.ConModales(Sub() fechas.btn_Guardar.PerformClick()))
+        Assert.False(fechas.IsDisposed)
+        Db.Value(mt, "ALTER TABLE Fechas RENAME TO [Fecha Parciales]")
         Dim textos = Ui.ConModales(Sub() fechas.btn_Guardar.PerformClick())
 
         Assert.Equal({"Se ha Guardado las Nuevas Fechas"}, textos)
-        Dim mt As String = Path.Combine(Directory.GetCurrentDirectory(), "mt.dat")
         Assert.Equal(Ui.Hoy(), Db.Value(mt, "SELECT [Fecha Parcial 3] FROM [Fecha Parciales] WHERE Num = '1'"))
         Assert.Equal("05/05/2026", Db.Value(mt, "SELECT [Fecha Parcial 1] FROM [Fecha Parciales] WHERE Num = '2'"))
         Assert.True(fechas.IsDisposed)

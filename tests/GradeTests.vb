@@ -57,11 +57,21 @@ Public Class GradeTests
         Assert.Equal({"Faltan Campos para llenar, verifique y vuelva a intentarlo"}, textos)
         Assert.Equal("7", Fila("2", "PRIMER PARCIAL"))
         Assert.False(forma.btn_Guardar.Enabled)
+
+        ' A database error while saving is shown, and export stays off.
+        forma.DGV_CALIFICACIONALUMNOS.Rows(1).Cells(4).Value = "8"
+        Db.Value(Path.Combine(Directory.GetCurrentDirectory(), "mt.dat"), "DROP TABLE [Maestros V Semestre]")
+        forma.chk_Guardar.Checked = False
+        textos = Guardar(forma)
+        Assert.Equal(2, textos.Count)
+        Assert.False(forma.btn_Exportar.Enabled)
     End Sub
 
     <Fact>
     Public Sub GuardarInPartial2WritesPartial1AgainAndPartial2()
-        Dim forma As Form1 = SelectionTests.HastaLaMateria(EnParcial(2), "FISICA")
+        Dim forma As Form1 = SelectionTests.HastaLaMateria(EnParcial(2) & "UPDATE [Maestros I Semestre] SET [Asistencia 2] = '10' WHERE Numero = '2';", "FISICA")
+        ' ANA has no second attendance yet; EVA's total is still summed.
+        Assert.Equal(25.0, forma.DGV_CALIFICACIONALUMNOS.Rows(1).Cells(12).Value)
         forma.DGV_CALIFICACIONALUMNOS.Rows(0).Cells(6).Value = "10"
         forma.DGV_CALIFICACIONALUMNOS.Rows(0).Cells(7).Value = "20"
         forma.DGV_CALIFICACIONALUMNOS.Rows(1).Cells(6).Value = "6"

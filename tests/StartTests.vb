@@ -6,7 +6,8 @@ Public Class StartTests
 
     <Fact>
     Public Sub TheStartShowsTodaysPartialTheCountsAndTheSemesters()
-        Dim forma As Form1 = Ui.Abrir(Alumnos & "UPDATE [Fecha Parciales] SET [Fecha Parcial 2] = '" & Ui.Hoy() & "' WHERE Num = '2';")
+        Dim forma As Form1 = Ui.Abrir(Alumnos & "UPDATE [Fecha Parciales] SET [Fecha Parcial 2] = NULL WHERE Num = '1';" &
+                                      "UPDATE [Fecha Parciales] SET [Fecha Parcial 2] = '" & Ui.Hoy() & "' WHERE Num = '2';")
 
         Assert.Equal(Ui.Hoy(), forma.lbl_Fecha.Text)
         Assert.Equal(Date.Now.Year & " - " & (Date.Now.Year + 1), forma.txt_CicloEscolar.Text)

@@ -13,7 +13,8 @@ Module Ui
 
     ''' <summary>
     ''' Runs accion while a timer closes every modal window (MsgBox, ShowDialog) that opens, first
-    ''' handing it to alAbrir when given. Returns the text of each message box that was closed.
+    ''' handing it to alAbrir when given; one that alAbrir gave a DialogResult ends with it. Returns
+    ''' the text of each message box that was closed.
     ''' </summary>
     Function ConModales(ByVal accion As Action, Optional ByVal alAbrir As Action(Of Form) = Nothing) As List(Of String)
         Dim textos As New List(Of String)
@@ -25,7 +26,7 @@ Module Ui
                         If alAbrir IsNot Nothing Then alAbrir(ventana)
                         Dim campo = ventana.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                         If campo IsNot Nothing Then textos.Add(CStr(campo.GetValue(ventana)))
-                        ventana.Close()
+                        If alAbrir Is Nothing OrElse ventana.DialogResult = DialogResult.None Then ventana.Close()
                     End If
                 Next
             End Sub
