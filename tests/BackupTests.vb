@@ -64,7 +64,7 @@ Public Class BackupTests
     End Sub
 
     <Fact>
-    Public Sub ACancelledExportWritesNothingAndAFailedOneIsReported()
+    Public Sub ACancelledExportWritesNothing()
         Dim forma As Form1 = EnParcial(1)
         Guardar(forma)
         ConArchivo(forma.SaveFileDialog1, Archivo(".imp"), Sub() forma.btn_Exportar.PerformClick())
@@ -72,9 +72,6 @@ Public Class BackupTests
         Guardar(forma)
         Assert.Empty(Ui.ConModales(Sub() forma.btn_Exportar.PerformClick()))
         Assert.Equal("anterior", File.ReadAllText(Archivo(".imp")))
-
-        Guardar(forma)
-        Assert.Single(ConArchivo(forma.SaveFileDialog1, "/proc/respaldo.imp", Sub() forma.btn_Exportar.PerformClick()))
     End Sub
 
     <Fact>
@@ -101,6 +98,10 @@ Public Class BackupTests
         Assert.Equal("7", Db.Value(mt, "SELECT [PRIMER PARCIAL] FROM [Maestros I Semestre] WHERE Numero = '2'"))
         Assert.Equal("6", Db.Value(mt, "SELECT [SEGUNDO PARCIAL] FROM [Maestros I Semestre] WHERE Numero = '2'"))
         Assert.Equal("Guardar", forma.chk_Guardar.Text)
+
+        ' A file that can't be written is reported.
+        forma.chk_ExportarT.Checked = True
+        Assert.Single(ConArchivo(forma.SaveFileDialog2, "/proc/respaldo.imp2", Sub() forma.btn_Exportar.PerformClick()))
     End Sub
 
     <Fact>
