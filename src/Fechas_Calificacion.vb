@@ -76,7 +76,7 @@ Public Class Fechas_Calificacion
                 Label1.Visible = False
                 txt_Password.Visible = False
             Else
-                MsgBox("Contraseña Erronea", 0 & vbCritical, "Control Calificaciones Pelnenia Zalvovo")
+                MsgBox("Contraseña Erronea", vbCritical, "Control Calificaciones Pelnenia Zalvovo")
                 GroupBox1.Visible = False
                 Label1.Visible = True
                 txt_Password.Visible = True
@@ -91,7 +91,7 @@ Public Class Fechas_Calificacion
         ' A failed update keeps the form open with the dates as typed.
         If Not MODIFICANDO_Fechas() OrElse Not MODIFICANDO_Fechas2() Then Exit Sub
         INICIARCONEXION()
-        MsgBox("Se ha Guardado las Nuevas Fechas", 0 & vbInformation, "Control Calificaciones Pelnenia Zalvovo")
+        MsgBox("Se ha Guardado las Nuevas Fechas", vbInformation, "Control Calificaciones Pelnenia Zalvovo")
         Form1.Show()
         Me.Close()
     End Sub

@@ -285,9 +285,7 @@ L0:
             Mensaje = "Esta copia de seguridad es del Maestros: " + txt_Docente.Text +
                 " del Grupo: " + txt_GRUPO.Text +
                 " y la Materia: " + txt_MATERIA.Text
-            ' 0 & vbExclamation concatenates to "048", which converts back to 48: an OK button
-            ' with the exclamation icon.
-            MsgBox(Mensaje, 0 & vbExclamation, TITULO)
+            MsgBox(Mensaje, vbExclamation, TITULO)
             Call limpiarTextbox()
         End If
     End Sub
@@ -319,7 +317,7 @@ L0:
         Else
 L0:
             txt_asistencia1.Text = 0
-            MsgBox("El valor debe ser numerico", 0 & vbExclamation, TITULO)
+            MsgBox("El valor debe ser numerico", vbExclamation, TITULO)
             txt_asistencia1.SelectAll()
         End If
         'Sumar calificaciones 
@@ -337,7 +335,7 @@ L0:
         Else
 L0:
             txt_asistencia2.Text = 0
-            MsgBox("El valor debe ser numerico", 0 & vbExclamation, TITULO)
+            MsgBox("El valor debe ser numerico", vbExclamation, TITULO)
             txt_asistencia2.SelectAll()
         End If
         'Sumar calificaciones 
@@ -355,7 +353,7 @@ L0:
         Else
 L0:
             txt_asistencia3.Text = 0
-            MsgBox("El valor debe ser numerico", 0 & vbExclamation, TITULO)
+            MsgBox("El valor debe ser numerico", vbExclamation, TITULO)
             txt_asistencia3.SelectAll()
         End If
         'Sumar calificaciones 
@@ -395,7 +393,7 @@ L0:
             Mensaje = "Esta copia de seguridad es del Maestros: " + txt_Docente.Text +
                 " del Grupo: " + txt_GRUPO.Text +
                 " y la Materia: " + txt_MATERIA.Text
-            MsgBox(Mensaje, 0 & vbExclamation, TITULO)
+            MsgBox(Mensaje, vbExclamation, TITULO)
             Call limpiarTextbox()
         End If
     End Sub
@@ -431,7 +429,7 @@ L0:
             Mensaje = "Esta copia de seguridad es del Maestros: " + txt_Docente.Text +
                 " del Grupo: " + txt_GRUPO.Text +
                 " y la Materia: " + txt_MATERIA.Text
-            MsgBox(Mensaje, 0 & vbExclamation, TITULO)
+            MsgBox(Mensaje, vbExclamation, TITULO)
 
             Call limpiarTextbox()
         End If
@@ -467,7 +465,7 @@ L0:
             Mensaje = "Esta copia de seguridad es del Maestros: " + txt_Docente.Text +
                 " del Grupo: " + txt_GRUPO.Text +
                 " y la Materia: " + txt_MATERIA.Text
-            MsgBox(Mensaje, 0 & vbExclamation, TITULO)
+            MsgBox(Mensaje, vbExclamation, TITULO)
             Call limpiarTextbox()
         End If
     End Sub
@@ -513,7 +511,7 @@ L0:
             Mensaje = "Esta copia de seguridad es del Maestros: " + txt_Docente.Text +
                 " del Grupo: " + txt_GRUPO.Text +
                 " y la Materia: " + txt_MATERIA.Text
-            MsgBox(Mensaje, 0 & vbExclamation, TITULO)
+            MsgBox(Mensaje, vbExclamation, TITULO)
             Call limpiarTextbox()
         End If
     End Sub
@@ -546,7 +544,7 @@ L0:
             Mensaje = "Esta copia de seguridad es del Maestros: " + txt_Docente.Text +
                 " del Grupo: " + txt_GRUPO.Text +
                 " y la Materia: " + txt_MATERIA.Text
-            MsgBox(Mensaje, 0 & vbExclamation, TITULO)
+            MsgBox(Mensaje, vbExclamation, TITULO)
             Call limpiarTextbox()
         End If
     End Sub

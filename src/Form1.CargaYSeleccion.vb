@@ -50,9 +50,7 @@ Partial Public Class Form1
             FILTRO_MATERIAS_V()
             btn_Guardar.Enabled = False
         Else
-            ' 0 & 48 joins to "048", which converts to style 48: an exclamation icon with an OK
-            ' button.
-            MsgBox("La Contraseña es Incorrecta", 0 & 48, TITULO)
+            MsgBox("La Contraseña es Incorrecta", MsgBoxStyle.Exclamation, TITULO)
         End If
     End Sub
 

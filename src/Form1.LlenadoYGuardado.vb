@@ -267,7 +267,7 @@ L5:     On Error GoTo L5
                 commDK.CommandText = SQL
                 commDK.ExecuteNonQuery()
             Next
-            MsgBox("La Calificacion se ha Actualizado, debe Importar el Archivo para enviarlos al Departamento de SERVICIOS ESCOLARES", 0 + 64, TITULO)
+            MsgBox("La Calificacion se ha Actualizado, debe Importar el Archivo para enviarlos al Departamento de SERVICIOS ESCOLARES", MsgBoxStyle.Information, TITULO)
             conexDK.Close()
         Catch ex As Exception
             MsgBox(Err.Description, vbExclamation, TITULO)
@@ -287,7 +287,7 @@ L5:     On Error GoTo L5
                 ' next row.
                 If N = cbo_NumC.Items.Count - 1 Then
 
-                    MsgBox("Los Alumnos han sido Evaluados", 64 + 0, TITULO)
+                    MsgBox("Los Alumnos han sido Evaluados", MsgBoxStyle.Information, TITULO)
                     conexDK.Close()
                 End If
             Catch ex As Exception
@@ -306,7 +306,7 @@ L5:     On Error GoTo L5
                 commDK.ExecuteNonQuery()
                 If N = cbo_NumC.Items.Count - 1 Then
 
-                    MsgBox("Los Alumnos han sido Evaluados", 64 + 0, TITULO)
+                    MsgBox("Los Alumnos han sido Evaluados", MsgBoxStyle.Information, TITULO)
                     conexDK.Close()
                 End If
             Catch ex As Exception

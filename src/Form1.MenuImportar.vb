@@ -43,8 +43,7 @@ SALIR:
             ' A backup from another teacher, group or subject cannot be saved.
             Me.btn_Guardar.Enabled = False
             LLENADO_POR_MATERIA()
-            ' 0 & 48 yields "048", read as style 48, the exclamation icon.
-            MsgBox("Esta copia de seguridad es del Maestros: " + Me.txt_Docente.Text + " del Grupo: " + Me.txt_GRUPO.Text + " y la Materia: " + Me.txt_MATERIA.Text, 0 & 48, TITULO)
+            MsgBox("Esta copia de seguridad es del Maestros: " + Me.txt_Docente.Text + " del Grupo: " + Me.txt_GRUPO.Text + " y la Materia: " + Me.txt_MATERIA.Text, MsgBoxStyle.Exclamation, TITULO)
             limpiarTextbox()
         End If
     End Sub
@@ -71,7 +70,7 @@ SALIR:
             End If
             Me.btn_Guardar.Enabled = False
             LLENADO_POR_MATERIA()
-            MsgBox("Esta copia de seguridad es del Maestros: " + Me.txt_Docente.Text + " del Grupo: " + Me.txt_GRUPO.Text + " y la Materia: " + Me.txt_MATERIA.Text, 0 & 48, TITULO)
+            MsgBox("Esta copia de seguridad es del Maestros: " + Me.txt_Docente.Text + " del Grupo: " + Me.txt_GRUPO.Text + " y la Materia: " + Me.txt_MATERIA.Text, MsgBoxStyle.Exclamation, TITULO)
             limpiarTextbox()
         End If
     End Sub

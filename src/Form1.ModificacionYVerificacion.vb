@@ -18,7 +18,7 @@ Partial Public Class Form1
             Try
                 commDK.ExecuteNonQuery()
                 If N = cbo_NumC.Items.Count - 1 Then
-                    MsgBox("Los Alumnos han sido Evaluados", 64 + 0, titulo)
+                    MsgBox("Los Alumnos han sido Evaluados", MsgBoxStyle.Information, titulo)
                     conexDK.Close()
                 End If
             Catch ex As Exception
@@ -82,7 +82,7 @@ Partial Public Class Form1
             Try
                 commDK.ExecuteNonQuery()
                 If N = cbo_NumC.Items.Count - 1 Then
-                    MsgBox("Los Alumnos han sido Evaluados", 64 + 0, titulo)
+                    MsgBox("Los Alumnos han sido Evaluados", MsgBoxStyle.Information, titulo)
                     conexDK.Close()
                 End If
             Catch ex As Exception
@@ -104,7 +104,7 @@ Partial Public Class Form1
             Try
                 commDK.ExecuteNonQuery()
                 If N = cbo_NumC.Items.Count - 1 Then
-                    MsgBox("Los Alumnos han sido Evaluados", 64 + 0, titulo)
+                    MsgBox("Los Alumnos han sido Evaluados", MsgBoxStyle.Information, titulo)
                     conexDK.Close()
                 End If
             Catch ex As Exception
@@ -252,7 +252,7 @@ Partial Public Class Form1
 
         End If
 Fals:
-        MsgBox("Faltan Campos para llenar, verifique y vuelva a intentarlo", 0 + 64, titulo)
+        MsgBox("Faltan Campos para llenar, verifique y vuelva a intentarlo", MsgBoxStyle.Information, titulo)
         Verificacion = False
         Exit Sub
 ' The save button and Verificacion become True only on this path.
@@ -283,7 +283,7 @@ Ver:
 
         End If
 Fals:
-        MsgBox("Faltan Campos para llenar, verifique y vuelva a intentarlo", 0 + 64, titulo)
+        MsgBox("Faltan Campos para llenar, verifique y vuelva a intentarlo", MsgBoxStyle.Information, titulo)
         Exit Sub
 Ver:
 
@@ -312,7 +312,7 @@ Ver:
 
         End If
 Fals:
-        MsgBox("Faltan Campos para llenar, verifique y vuelva a intentarlo", 0 + 64, titulo)
+        MsgBox("Faltan Campos para llenar, verifique y vuelva a intentarlo", MsgBoxStyle.Information, titulo)
         Exit Sub
 Ver:
 

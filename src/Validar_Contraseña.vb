@@ -17,7 +17,7 @@ Public Class Validar_Contraseña
                 End If
             Next
         Else
-            MsgBox("haz excedido el numero de intentos, vuelve a intentar de nuevo", 0 & 64, Form1.TITULO)
+            MsgBox("haz excedido el numero de intentos, vuelve a intentar de nuevo", MsgBoxStyle.Information, Form1.TITULO)
             Form1.cbo_MATERIA.Enabled = False
             Form1.DGV_CALIFICACIONALUMNOS.Rows.Clear()
             Form1.Enabled = True
@@ -55,7 +55,7 @@ Public Class Validar_Contraseña
     End Sub
 
     Private Sub txt_Contraseña_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles txt_Contraseña.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             VERIFICACIONDELOSDOCENTES()
         End If
     End Sub
