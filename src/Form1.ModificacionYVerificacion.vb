@@ -18,11 +18,11 @@ Partial Public Class Form1
             Try
                 commDK.ExecuteNonQuery()
                 If N = cbo_NumC.Items.Count - 1 Then
-                    MsgBox("Los Alumnos han sido Evaluados", MsgBoxStyle.Information, titulo)
+                    MsgBox("Los Alumnos han sido Evaluados", MsgBoxStyle.Information, TITULO)
                     conexDK.Close()
                 End If
             Catch ex As Exception
-                MsgBox(Err.Description, MsgBoxStyle.Exclamation, titulo)
+                MsgBox(Err.Description, MsgBoxStyle.Exclamation, TITULO)
             End Try
         Next
 
@@ -44,7 +44,7 @@ Partial Public Class Form1
 
                 End If
             Catch ex As Exception
-                MsgBox(Err.Description, MsgBoxStyle.Exclamation, titulo)
+                MsgBox(Err.Description, MsgBoxStyle.Exclamation, TITULO)
             End Try
         Next
     End Sub
@@ -64,7 +64,7 @@ Partial Public Class Form1
 
                 End If
             Catch ex As Exception
-                MsgBox(Err.Description, MsgBoxStyle.Exclamation, titulo)
+                MsgBox(Err.Description, MsgBoxStyle.Exclamation, TITULO)
             End Try
         Next
 
@@ -82,11 +82,11 @@ Partial Public Class Form1
             Try
                 commDK.ExecuteNonQuery()
                 If N = cbo_NumC.Items.Count - 1 Then
-                    MsgBox("Los Alumnos han sido Evaluados", MsgBoxStyle.Information, titulo)
+                    MsgBox("Los Alumnos han sido Evaluados", MsgBoxStyle.Information, TITULO)
                     conexDK.Close()
                 End If
             Catch ex As Exception
-                MsgBox(Err.Description, MsgBoxStyle.Exclamation, titulo)
+                MsgBox(Err.Description, MsgBoxStyle.Exclamation, TITULO)
             End Try
         Next
 
@@ -104,11 +104,11 @@ Partial Public Class Form1
             Try
                 commDK.ExecuteNonQuery()
                 If N = cbo_NumC.Items.Count - 1 Then
-                    MsgBox("Los Alumnos han sido Evaluados", MsgBoxStyle.Information, titulo)
+                    MsgBox("Los Alumnos han sido Evaluados", MsgBoxStyle.Information, TITULO)
                     conexDK.Close()
                 End If
             Catch ex As Exception
-                MsgBox(Err.Description, MsgBoxStyle.Exclamation, titulo)
+                MsgBox(Err.Description, MsgBoxStyle.Exclamation, TITULO)
             End Try
         Next
 
@@ -252,7 +252,7 @@ Partial Public Class Form1
 
         End If
 Fals:
-        MsgBox("Faltan Campos para llenar, verifique y vuelva a intentarlo", MsgBoxStyle.Information, titulo)
+        MsgBox("Faltan Campos para llenar, verifique y vuelva a intentarlo", MsgBoxStyle.Information, TITULO)
         Verificacion = False
         Exit Sub
 ' The save button and Verificacion become True only on this path.
@@ -283,7 +283,7 @@ Ver:
 
         End If
 Fals:
-        MsgBox("Faltan Campos para llenar, verifique y vuelva a intentarlo", MsgBoxStyle.Information, titulo)
+        MsgBox("Faltan Campos para llenar, verifique y vuelva a intentarlo", MsgBoxStyle.Information, TITULO)
         Exit Sub
 Ver:
 
@@ -312,7 +312,7 @@ Ver:
 
         End If
 Fals:
-        MsgBox("Faltan Campos para llenar, verifique y vuelva a intentarlo", MsgBoxStyle.Information, titulo)
+        MsgBox("Faltan Campos para llenar, verifique y vuelva a intentarlo", MsgBoxStyle.Information, TITULO)
         Exit Sub
 Ver:
 
