@@ -239,8 +239,7 @@ TERMINARGUARDAR1:
         ' "" set below. RemoveAt on an empty list is skipped the same way.
         On Error Resume Next
         Dim Campos() As String
-        Dim TextoaPasar As String = txt_InformacionImp.Text
-        Campos = TextoaPasar.Split("-"c)
+        Campos = txt_InformacionImp.Text.Split("-"c)
 
 
         ' Cleared first so fields absent from the file end empty instead of keeping earlier
@@ -293,8 +292,7 @@ TERMINARGUARDAR1:
     Private Sub DATOS_IMPORTAR2Parciales()
         On Error Resume Next
         Dim Campos() As String
-        Dim TextoaPasar As String = txt_InformacionImp.Text
-        Campos = TextoaPasar.Split("-"c)
+        Campos = txt_InformacionImp.Text.Split("-"c)
 
 
         txt_NumC.Text = ""
@@ -341,8 +339,7 @@ TERMINARGUARDAR1:
     Private Sub DATOS_IMPORTAR3Parciales()
         On Error Resume Next
         Dim Campos() As String
-        Dim TextoaPasar As String = txt_InformacionImp.Text
-        Campos = TextoaPasar.Split("-"c)
+        Campos = txt_InformacionImp.Text.Split("-"c)
 
 
         txt_NumC.Text = ""
@@ -389,8 +386,7 @@ TERMINARGUARDAR1:
     Private Sub DATOS_IMPORTAR1y2Parciales()
         On Error Resume Next
         Dim Campos() As String
-        Dim TextoaPasar As String = txt_InformacionImp.Text
-        Campos = TextoaPasar.Split("-"c)
+        Campos = txt_InformacionImp.Text.Split("-"c)
 
 
         txt_NumC.Text = ""
@@ -445,8 +441,7 @@ TERMINARGUARDAR1:
     Private Sub DATOS_IMPORTAR1al3Parciales()
         On Error Resume Next
         Dim Campos() As String
-        Dim TextoaPasar As String = txt_InformacionImp.Text
-        Campos = TextoaPasar.Split("-"c)
+        Campos = txt_InformacionImp.Text.Split("-"c)
 
         txt_NumC.Text = ""
         txt_NControlC.Text = ""

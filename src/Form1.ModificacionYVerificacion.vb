@@ -191,8 +191,7 @@ Partial Public Class Form1
     ''' keeps the value inside its SQL literal. For example, D'A becomes D''A.
     ''' </summary>
     Private Function SqlTexto(ByVal valor As Object) As String
-        Dim texto As String = "" & valor
-        Return texto.Replace("'", "''")
+        Return ("" & valor).Replace("'", "''")
     End Function
     ''' <summary>
     ''' This restores visibility only. Columns locked by Ocultar_Columnas stay read-only.
