@@ -493,15 +493,11 @@ siguiente4:
                 mn_importar3.Enabled = True
                 mn_importar1al3.Enabled = True
                 mn_Import_1.Enabled = True
-                mn_Import_1.Enabled = True
-                mn_Import_2.Enabled = True
                 mn_Import_2.Enabled = True
             Else
                 mn_importar3.Enabled = False
                 mn_importar1al3.Enabled = False
                 mn_Import_1.Enabled = False
-                mn_Import_1.Enabled = False
-                mn_Import_2.Enabled = False
                 mn_Import_2.Enabled = False
             End If
         End If
@@ -514,11 +510,9 @@ siguiente4:
                 mn_importar2.Enabled = True
                 mn_importar1y2.Enabled = True
                 mn_Import_1.Enabled = True
-                mn_Import_1.Enabled = True
             Else
                 mn_importar2.Enabled = False
                 mn_importar1y2.Enabled = False
-                mn_Import_1.Enabled = False
                 mn_Import_1.Enabled = False
             End If
         End If

@@ -1,10 +1,10 @@
 Public Class Validar_Contraseña
-    Dim N, N2, N1, Intentos As Integer
+    Dim N, Intentos As Integer
     Private Sub VERIFICACIONDELOSDOCENTES()
         Form1.Usuario = False
 
         If Me.Intentos < 2 Then
-            For Me.N = 0 To Me.cbo_gpo.Items.Count - 1
+            For N = 0 To Me.cbo_gpo.Items.Count - 1
                 If lbl_docente.Text = cbo_docente.Items.Item(N) AndAlso _
                    lbl_Grupo.Text = cbo_gpo.Items.Item(N) AndAlso _
                    txt_Contraseña.Text = cbo_contraseña.Items.Item(N) Then
